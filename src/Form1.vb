@@ -10,4 +10,12 @@ Public Class Form1
         Label8.Text = My.Settings.Professor
     End Sub
 
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Form17.Show()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Form19.Show()
+    End Sub
+
 End Class

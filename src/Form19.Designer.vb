@@ -764,7 +764,7 @@ Partial Class Form19
         '
         'ΕικόναPictureBox
         '
-        Me.ΕικόναPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True))
+        Me.ΕικόναPictureBox.DataBindings.Add("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True)
         Me.ΕικόναPictureBox.Location = New System.Drawing.Point(12, 120)
         Me.ΕικόναPictureBox.Name = "ΕικόναPictureBox"
         Me.ΕικόναPictureBox.Size = New System.Drawing.Size(950, 550)
@@ -933,7 +933,7 @@ Partial Class Form19
         'PosY5Label1
         '
         Me.PosY5Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY5", True))
+        Me.PosY5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosY5Label1.Location = New System.Drawing.Point(1265, 644)
         Me.PosY5Label1.Name = "PosY5Label1"
         Me.PosY5Label1.Size = New System.Drawing.Size(47, 13)
@@ -942,7 +942,7 @@ Partial Class Form19
         'PosX5Label1
         '
         Me.PosX5Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX5", True))
+        Me.PosX5Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosX5Label1.Location = New System.Drawing.Point(1162, 644)
         Me.PosX5Label1.Name = "PosX5Label1"
         Me.PosX5Label1.Size = New System.Drawing.Size(47, 13)
@@ -951,7 +951,7 @@ Partial Class Form19
         'PosY4Label1
         '
         Me.PosY4Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY4", True))
+        Me.PosY4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosY4Label1.Location = New System.Drawing.Point(1265, 581)
         Me.PosY4Label1.Name = "PosY4Label1"
         Me.PosY4Label1.Size = New System.Drawing.Size(47, 13)
@@ -960,7 +960,7 @@ Partial Class Form19
         'PosX4Label1
         '
         Me.PosX4Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX4", True))
+        Me.PosX4Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosX4Label1.Location = New System.Drawing.Point(1162, 581)
         Me.PosX4Label1.Name = "PosX4Label1"
         Me.PosX4Label1.Size = New System.Drawing.Size(47, 13)
@@ -969,7 +969,7 @@ Partial Class Form19
         'PosY3Label1
         '
         Me.PosY3Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY3", True))
+        Me.PosY3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosY3Label1.Location = New System.Drawing.Point(1265, 518)
         Me.PosY3Label1.Name = "PosY3Label1"
         Me.PosY3Label1.Size = New System.Drawing.Size(47, 13)
@@ -978,7 +978,7 @@ Partial Class Form19
         'PosX3Label1
         '
         Me.PosX3Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX3", True))
+        Me.PosX3Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosX3Label1.Location = New System.Drawing.Point(1162, 518)
         Me.PosX3Label1.Name = "PosX3Label1"
         Me.PosX3Label1.Size = New System.Drawing.Size(47, 13)
@@ -987,7 +987,7 @@ Partial Class Form19
         'PosY2Label1
         '
         Me.PosY2Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY2", True))
+        Me.PosY2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosY2Label1.Location = New System.Drawing.Point(1266, 456)
         Me.PosY2Label1.Name = "PosY2Label1"
         Me.PosY2Label1.Size = New System.Drawing.Size(47, 13)
@@ -996,7 +996,7 @@ Partial Class Form19
         'PosX2Label1
         '
         Me.PosX2Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX2", True))
+        Me.PosX2Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosX2Label1.Location = New System.Drawing.Point(1161, 456)
         Me.PosX2Label1.Name = "PosX2Label1"
         Me.PosX2Label1.Size = New System.Drawing.Size(47, 13)
@@ -1005,7 +1005,7 @@ Partial Class Form19
         'PosY1Label1
         '
         Me.PosY1Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosY1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY1", True))
+        Me.PosY1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosY1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosY1Label1.Location = New System.Drawing.Point(1264, 398)
         Me.PosY1Label1.Name = "PosY1Label1"
         Me.PosY1Label1.Size = New System.Drawing.Size(47, 13)
@@ -1014,7 +1014,7 @@ Partial Class Form19
         'PosX1Label1
         '
         Me.PosX1Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PosX1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX1", True))
+        Me.PosX1Label1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Φωτοκουίζ_2BindingSource, "PosX1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PosX1Label1.Location = New System.Drawing.Point(1161, 398)
         Me.PosX1Label1.Name = "PosX1Label1"
         Me.PosX1Label1.Size = New System.Drawing.Size(47, 13)

@@ -208,6 +208,16 @@ Namespace My
                 Me("Professor") = value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|MyDatabase_2.db")>  _
+        Public ReadOnly Property MyDatabase_2ConnectionString() As String
+            Get
+                Return CType(Me("MyDatabase_2ConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
