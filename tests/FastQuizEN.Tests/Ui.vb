@@ -1,0 +1,98 @@
+Imports System.Collections.Concurrent
+Imports System.Linq
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+' Mono's WinForms wants every form on one thread, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Shared by the tests that drive the program's forms: runs each step on one UI thread, starts
+''' from default settings with no form open, and answers message boxes while recording their text.
+''' </summary>
+Public Module Ui
+
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Thread
+
+    ''' <summary>Runs the step on the one UI thread and waits for it; a failure is rethrown here.</summary>
+    Public Sub Run(ByVal stepToRun As Action)
+        SyncLock work
+            If uiThread Is Nothing Then
+                uiThread = New Thread(Sub()
+                                          For Each item As Action In work.GetConsumingEnumerable()
+                                              item()
+                                          Next
+                                      End Sub)
+                uiThread.IsBackground = True
+                uiThread.SetApartmentState(ApartmentState.STA)
+                uiThread.Start()
+            End If
+        End SyncLock
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         stepToRun()
+                     Catch ex As Exception
+                         failure = ExceptionDispatchInfo.Capture(ex)
+                     Finally
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("UI step still running (an unanswered dialog?)")
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>Lets a Show, Close or Load take effect.</summary>
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>Closes every open form and puts the settings back to their defaults.</summary>
+    Public Sub Fresh()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+            f.Dispose()
+        Next
+        Pump()
+        My.Settings.Reset()
+    End Sub
+
+    ''' <summary>The open form of the given type, or Nothing.</summary>
+    Public Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) Not f.IsDisposed)
+    End Function
+
+    ''' <summary>
+    ''' Runs the step, answering every message box that opens with the given button (or closing it),
+    ''' and returns the boxes' texts in order.
+    ''' </summary>
+    Public Function Messages(ByVal stepToRun As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Dim watcher As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler watcher.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    If Not answered.Add(box) Then Continue For
+                    ' Mono's MessageBoxForm paints its text from this field.
+                    texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                    Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
+                    If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                Next
+            End Sub
+        watcher.Start()
+        Try
+            stepToRun()
+            Pump()
+        Finally
+            watcher.Dispose()
+        End Try
+        Return texts
+    End Function
+
+End Module
