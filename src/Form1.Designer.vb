@@ -30,6 +30,11 @@ Partial Class Form1
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -110,6 +115,61 @@ Partial Class Form1
         Me.Label8.Name = "Label8"
         Me.Label8.TabIndex = 7
         '
+        'Button1
+        '
+        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.Red
+        Me.Button1.Location = New System.Drawing.Point(30, 160)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(360, 40)
+        Me.Button1.TabIndex = 8
+        Me.Button1.Text = "NEW STUDENT ENTRY"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button2.ForeColor = System.Drawing.Color.Red
+        Me.Button2.Location = New System.Drawing.Point(30, 210)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(360, 40)
+        Me.Button2.TabIndex = 9
+        Me.Button2.Text = "EXAMS ENTRY"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button3.ForeColor = System.Drawing.Color.Red
+        Me.Button3.Location = New System.Drawing.Point(30, 260)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(360, 40)
+        Me.Button3.TabIndex = 10
+        Me.Button3.Text = "PAIRING EXERCISES UPDATE"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button4.ForeColor = System.Drawing.Color.Red
+        Me.Button4.Location = New System.Drawing.Point(30, 310)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(360, 40)
+        Me.Button4.TabIndex = 11
+        Me.Button4.Text = "MULTIPLE CHOICE EXERCISES UPDATE"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button5.ForeColor = System.Drawing.Color.Red
+        Me.Button5.Location = New System.Drawing.Point(30, 360)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(360, 40)
+        Me.Button5.TabIndex = 12
+        Me.Button5.Text = "WORD COMPLETION EXERCISES UPDATE"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
         'Button6
         '
         Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
@@ -117,7 +177,7 @@ Partial Class Form1
         Me.Button6.Location = New System.Drawing.Point(30, 410)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(360, 40)
-        Me.Button6.TabIndex = 8
+        Me.Button6.TabIndex = 13
         Me.Button6.Text = "PHOTOQUIZ 1 UPDATE"
         Me.Button6.UseVisualStyleBackColor = True
         '
@@ -128,7 +188,7 @@ Partial Class Form1
         Me.Button7.Location = New System.Drawing.Point(30, 460)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(360, 40)
-        Me.Button7.TabIndex = 9
+        Me.Button7.TabIndex = 14
         Me.Button7.Text = "PHOTOQUIZ 2 UPDATE"
         Me.Button7.UseVisualStyleBackColor = True
         '
@@ -139,6 +199,11 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(800, 530)
         Me.Controls.Add(Me.Button7)
         Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label6)
@@ -162,6 +227,11 @@ Partial Class Form1
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button7 As System.Windows.Forms.Button
 End Class

@@ -85,6 +85,7 @@ Public Class Form10
         ' row and moves the binding to it. UpdateAll writes that empty row to the database at
         ' once, and Button2 later saves the student's edits to the same row.
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         'buttons_enable
         Button2.Enabled = True

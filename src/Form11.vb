@@ -22,6 +22,7 @@ Public Class Form11
         Button3.Enabled = False
 
         Ασκήσεις_αντιστοίχησηςBindingSource.AddNew()
+        Ασκήσεις_αντιστοίχησηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.AutoScrollPosition = New Point(0, 0)
     End Sub

@@ -535,7 +535,7 @@ Partial Class Form12
         'Έλεγχος_1αCheckBox
         '
         Me.Έλεγχος_1αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
+        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
         Me.Έλεγχος_1αCheckBox.Location = New System.Drawing.Point(509, 378)
         Me.Έλεγχος_1αCheckBox.Name = "Έλεγχος_1αCheckBox"
         Me.Έλεγχος_1αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -545,7 +545,7 @@ Partial Class Form12
         'Έλεγχος_1βCheckBox
         '
         Me.Έλεγχος_1βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
+        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
         Me.Έλεγχος_1βCheckBox.Location = New System.Drawing.Point(509, 434)
         Me.Έλεγχος_1βCheckBox.Name = "Έλεγχος_1βCheckBox"
         Me.Έλεγχος_1βCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -555,7 +555,7 @@ Partial Class Form12
         'Έλεγχος_1γCheckBox
         '
         Me.Έλεγχος_1γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
+        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
         Me.Έλεγχος_1γCheckBox.Location = New System.Drawing.Point(509, 490)
         Me.Έλεγχος_1γCheckBox.Name = "Έλεγχος_1γCheckBox"
         Me.Έλεγχος_1γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -565,7 +565,7 @@ Partial Class Form12
         'Έλεγχος_1δCheckBox
         '
         Me.Έλεγχος_1δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
+        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
         Me.Έλεγχος_1δCheckBox.Location = New System.Drawing.Point(509, 546)
         Me.Έλεγχος_1δCheckBox.Name = "Έλεγχος_1δCheckBox"
         Me.Έλεγχος_1δCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -575,7 +575,7 @@ Partial Class Form12
         'Έλεγχος_2αCheckBox
         '
         Me.Έλεγχος_2αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
+        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
         Me.Έλεγχος_2αCheckBox.Location = New System.Drawing.Point(1190, 378)
         Me.Έλεγχος_2αCheckBox.Name = "Έλεγχος_2αCheckBox"
         Me.Έλεγχος_2αCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -585,7 +585,7 @@ Partial Class Form12
         'Έλεγχος_2βCheckBox
         '
         Me.Έλεγχος_2βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
+        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
         Me.Έλεγχος_2βCheckBox.Location = New System.Drawing.Point(1190, 434)
         Me.Έλεγχος_2βCheckBox.Name = "Έλεγχος_2βCheckBox"
         Me.Έλεγχος_2βCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -595,7 +595,7 @@ Partial Class Form12
         'Έλεγχος_2γCheckBox
         '
         Me.Έλεγχος_2γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
+        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
         Me.Έλεγχος_2γCheckBox.Location = New System.Drawing.Point(1190, 490)
         Me.Έλεγχος_2γCheckBox.Name = "Έλεγχος_2γCheckBox"
         Me.Έλεγχος_2γCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -605,7 +605,7 @@ Partial Class Form12
         'Έλεγχος_2δCheckBox
         '
         Me.Έλεγχος_2δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
+        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
         Me.Έλεγχος_2δCheckBox.Location = New System.Drawing.Point(1190, 546)
         Me.Έλεγχος_2δCheckBox.Name = "Έλεγχος_2δCheckBox"
         Me.Έλεγχος_2δCheckBox.Size = New System.Drawing.Size(107, 24)
@@ -615,7 +615,7 @@ Partial Class Form12
         'Έλεγχος_3αCheckBox
         '
         Me.Έλεγχος_3αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
+        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
         Me.Έλεγχος_3αCheckBox.Location = New System.Drawing.Point(509, 717)
         Me.Έλεγχος_3αCheckBox.Name = "Έλεγχος_3αCheckBox"
         Me.Έλεγχος_3αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -625,7 +625,7 @@ Partial Class Form12
         'Έλεγχος_3βCheckBox
         '
         Me.Έλεγχος_3βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
+        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
         Me.Έλεγχος_3βCheckBox.Location = New System.Drawing.Point(509, 773)
         Me.Έλεγχος_3βCheckBox.Name = "Έλεγχος_3βCheckBox"
         Me.Έλεγχος_3βCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -635,7 +635,7 @@ Partial Class Form12
         'Έλεγχος_3γCheckBox
         '
         Me.Έλεγχος_3γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
+        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
         Me.Έλεγχος_3γCheckBox.Location = New System.Drawing.Point(509, 829)
         Me.Έλεγχος_3γCheckBox.Name = "Έλεγχος_3γCheckBox"
         Me.Έλεγχος_3γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -645,7 +645,7 @@ Partial Class Form12
         'Έλεγχος_3δCheckBox
         '
         Me.Έλεγχος_3δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
+        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
         Me.Έλεγχος_3δCheckBox.Location = New System.Drawing.Point(509, 885)
         Me.Έλεγχος_3δCheckBox.Name = "Έλεγχος_3δCheckBox"
         Me.Έλεγχος_3δCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -655,7 +655,7 @@ Partial Class Form12
         'Έλεγχος_4αCheckBox
         '
         Me.Έλεγχος_4αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
+        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
         Me.Έλεγχος_4αCheckBox.Location = New System.Drawing.Point(1190, 717)
         Me.Έλεγχος_4αCheckBox.Name = "Έλεγχος_4αCheckBox"
         Me.Έλεγχος_4αCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -665,7 +665,7 @@ Partial Class Form12
         'Έλεγχος_4βCheckBox
         '
         Me.Έλεγχος_4βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
+        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
         Me.Έλεγχος_4βCheckBox.Location = New System.Drawing.Point(1190, 773)
         Me.Έλεγχος_4βCheckBox.Name = "Έλεγχος_4βCheckBox"
         Me.Έλεγχος_4βCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -675,7 +675,7 @@ Partial Class Form12
         'Έλεγχος_4γCheckBox
         '
         Me.Έλεγχος_4γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
+        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
         Me.Έλεγχος_4γCheckBox.Location = New System.Drawing.Point(1190, 829)
         Me.Έλεγχος_4γCheckBox.Name = "Έλεγχος_4γCheckBox"
         Me.Έλεγχος_4γCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -685,7 +685,7 @@ Partial Class Form12
         'Έλεγχος_4δCheckBox
         '
         Me.Έλεγχος_4δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
+        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
         Me.Έλεγχος_4δCheckBox.Location = New System.Drawing.Point(1190, 885)
         Me.Έλεγχος_4δCheckBox.Name = "Έλεγχος_4δCheckBox"
         Me.Έλεγχος_4δCheckBox.Size = New System.Drawing.Size(104, 24)

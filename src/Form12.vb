@@ -159,6 +159,7 @@ Partial Public Class Form12
         ' AddNew makes the blank row current, so the student and result fields edit this new
         ' record until Button2 saves it.
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
         ' Button2 can submit only after a record exists. Button1 stays off until Button2 finishes,

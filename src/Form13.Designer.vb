@@ -832,7 +832,7 @@ Partial Class Form13
         'Έλεγχος_1αCheckBox
         '
         Me.Έλεγχος_1αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
+        Me.Έλεγχος_1αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1α", True))
         Me.Έλεγχος_1αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1αCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1αCheckBox.Location = New System.Drawing.Point(147, 320)
@@ -854,7 +854,7 @@ Partial Class Form13
         'Έλεγχος_1βCheckBox
         '
         Me.Έλεγχος_1βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
+        Me.Έλεγχος_1βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1β", True))
         Me.Έλεγχος_1βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1βCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1βCheckBox.Location = New System.Drawing.Point(147, 376)
@@ -876,7 +876,7 @@ Partial Class Form13
         'Έλεγχος_1γCheckBox
         '
         Me.Έλεγχος_1γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
+        Me.Έλεγχος_1γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1γ", True))
         Me.Έλεγχος_1γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1γCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1γCheckBox.Location = New System.Drawing.Point(147, 432)
@@ -898,7 +898,7 @@ Partial Class Form13
         'Έλεγχος_1δCheckBox
         '
         Me.Έλεγχος_1δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
+        Me.Έλεγχος_1δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 1δ", True))
         Me.Έλεγχος_1δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_1δCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_1δCheckBox.Location = New System.Drawing.Point(147, 488)
@@ -930,7 +930,7 @@ Partial Class Form13
         'Έλεγχος_2αCheckBox
         '
         Me.Έλεγχος_2αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
+        Me.Έλεγχος_2αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2α", True))
         Me.Έλεγχος_2αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2αCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_2αCheckBox.Location = New System.Drawing.Point(827, 323)
@@ -952,7 +952,7 @@ Partial Class Form13
         'Έλεγχος_2βCheckBox
         '
         Me.Έλεγχος_2βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
+        Me.Έλεγχος_2βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2β", True))
         Me.Έλεγχος_2βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2βCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_2βCheckBox.Location = New System.Drawing.Point(827, 379)
@@ -974,7 +974,7 @@ Partial Class Form13
         'Έλεγχος_2γCheckBox
         '
         Me.Έλεγχος_2γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
+        Me.Έλεγχος_2γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2γ", True))
         Me.Έλεγχος_2γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2γCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_2γCheckBox.Location = New System.Drawing.Point(827, 435)
@@ -996,7 +996,7 @@ Partial Class Form13
         'Έλεγχος_2δCheckBox
         '
         Me.Έλεγχος_2δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
+        Me.Έλεγχος_2δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 2δ", True))
         Me.Έλεγχος_2δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_2δCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_2δCheckBox.Location = New System.Drawing.Point(827, 491)
@@ -1028,7 +1028,7 @@ Partial Class Form13
         'Έλεγχος_3αCheckBox
         '
         Me.Έλεγχος_3αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
+        Me.Έλεγχος_3αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3α", True))
         Me.Έλεγχος_3αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3αCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3αCheckBox.Location = New System.Drawing.Point(147, 632)
@@ -1050,7 +1050,7 @@ Partial Class Form13
         'Έλεγχος_3βCheckBox
         '
         Me.Έλεγχος_3βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
+        Me.Έλεγχος_3βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3β", True))
         Me.Έλεγχος_3βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3βCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3βCheckBox.Location = New System.Drawing.Point(147, 688)
@@ -1072,7 +1072,7 @@ Partial Class Form13
         'Έλεγχος_3γCheckBox
         '
         Me.Έλεγχος_3γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
+        Me.Έλεγχος_3γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3γ", True))
         Me.Έλεγχος_3γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3γCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3γCheckBox.Location = New System.Drawing.Point(147, 744)
@@ -1094,7 +1094,7 @@ Partial Class Form13
         'Έλεγχος_3δCheckBox
         '
         Me.Έλεγχος_3δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
+        Me.Έλεγχος_3δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 3δ", True))
         Me.Έλεγχος_3δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_3δCheckBox.ForeColor = System.Drawing.Color.Black
         Me.Έλεγχος_3δCheckBox.Location = New System.Drawing.Point(147, 800)
@@ -1126,7 +1126,7 @@ Partial Class Form13
         'Έλεγχος_4αCheckBox
         '
         Me.Έλεγχος_4αCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
+        Me.Έλεγχος_4αCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4α", True))
         Me.Έλεγχος_4αCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4αCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_4αCheckBox.Location = New System.Drawing.Point(827, 632)
@@ -1148,7 +1148,7 @@ Partial Class Form13
         'Έλεγχος_4βCheckBox
         '
         Me.Έλεγχος_4βCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
+        Me.Έλεγχος_4βCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4β", True))
         Me.Έλεγχος_4βCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4βCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_4βCheckBox.Location = New System.Drawing.Point(827, 688)
@@ -1170,7 +1170,7 @@ Partial Class Form13
         'Έλεγχος_4γCheckBox
         '
         Me.Έλεγχος_4γCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
+        Me.Έλεγχος_4γCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4γ", True))
         Me.Έλεγχος_4γCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4γCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_4γCheckBox.Location = New System.Drawing.Point(827, 744)
@@ -1192,7 +1192,7 @@ Partial Class Form13
         'Έλεγχος_4δCheckBox
         '
         Me.Έλεγχος_4δCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
+        Me.Έλεγχος_4δCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_επιλογής_του_σωστούBindingSource, "Έλεγχος 4δ", True))
         Me.Έλεγχος_4δCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Έλεγχος_4δCheckBox.ForeColor = System.Drawing.Color.White
         Me.Έλεγχος_4δCheckBox.Location = New System.Drawing.Point(827, 800)

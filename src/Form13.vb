@@ -29,6 +29,7 @@ Public Class Form13
 
         'Οταν πατηθεί το Button1 προστίθεται ένα νέο record
         Ασκήσεις_επιλογής_του_σωστούBindingSource.AddNew()
+        Ασκήσεις_επιλογής_του_σωστούBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
 
         'Καθώς πατάται το Button1, ένα νέο record προστίθεται  και υποβάλλονται οι αλλαγές στη βάση δεδομένων 
         TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)

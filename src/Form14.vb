@@ -63,6 +63,7 @@ Public Class Form14
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 
         ' After a row is added, the answer key and the saved course and chapter are hidden again

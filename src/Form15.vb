@@ -19,6 +19,7 @@ Public Class Form15
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Validate()
         Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.AddNew()
+        Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Button1.Enabled = False
         Button2.Enabled = True

@@ -549,7 +549,7 @@ Partial Class Form16
         '
         Me.Φωτο1PictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.Φωτο1PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο1PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True))
+        Me.Φωτο1PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True)
         Me.Φωτο1PictureBox.Location = New System.Drawing.Point(28, 305)
         Me.Φωτο1PictureBox.Name = "Φωτο1PictureBox"
         Me.Φωτο1PictureBox.Size = New System.Drawing.Size(368, 260)
@@ -561,7 +561,7 @@ Partial Class Form16
         '
         Me.Φωτο2PictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.Φωτο2PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο2PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True))
+        Me.Φωτο2PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True)
         Me.Φωτο2PictureBox.Location = New System.Drawing.Point(28, 653)
         Me.Φωτο2PictureBox.Name = "Φωτο2PictureBox"
         Me.Φωτο2PictureBox.Size = New System.Drawing.Size(368, 260)
@@ -573,7 +573,7 @@ Partial Class Form16
         '
         Me.Φωτο3PictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.Φωτο3PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο3PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True))
+        Me.Φωτο3PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True)
         Me.Φωτο3PictureBox.Location = New System.Drawing.Point(482, 305)
         Me.Φωτο3PictureBox.Name = "Φωτο3PictureBox"
         Me.Φωτο3PictureBox.Size = New System.Drawing.Size(368, 260)
@@ -585,7 +585,7 @@ Partial Class Form16
         '
         Me.Φωτο4PictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.Φωτο4PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο4PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True))
+        Me.Φωτο4PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True)
         Me.Φωτο4PictureBox.Location = New System.Drawing.Point(482, 653)
         Me.Φωτο4PictureBox.Name = "Φωτο4PictureBox"
         Me.Φωτο4PictureBox.Size = New System.Drawing.Size(368, 260)

@@ -80,6 +80,7 @@ Public Class Form16
         ' fresh exam row.
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Όνομα1Label1.Visible = False
         Όνομα2Label1.Visible = False

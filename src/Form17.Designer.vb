@@ -620,7 +620,7 @@ Partial Class Form17
         '
         Me.Φωτο1PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο1PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο1PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True))
+        Me.Φωτο1PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο1", True)
         Me.Φωτο1PictureBox.Location = New System.Drawing.Point(20, 162)
         Me.Φωτο1PictureBox.Name = "Φωτο1PictureBox"
         Me.Φωτο1PictureBox.Size = New System.Drawing.Size(350, 223)
@@ -632,7 +632,7 @@ Partial Class Form17
         '
         Me.Φωτο2PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο2PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο2PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True))
+        Me.Φωτο2PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο2", True)
         Me.Φωτο2PictureBox.Location = New System.Drawing.Point(20, 478)
         Me.Φωτο2PictureBox.Name = "Φωτο2PictureBox"
         Me.Φωτο2PictureBox.Size = New System.Drawing.Size(350, 223)
@@ -644,7 +644,7 @@ Partial Class Form17
         '
         Me.Φωτο3PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο3PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο3PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True))
+        Me.Φωτο3PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο3", True)
         Me.Φωτο3PictureBox.Location = New System.Drawing.Point(448, 162)
         Me.Φωτο3PictureBox.Name = "Φωτο3PictureBox"
         Me.Φωτο3PictureBox.Size = New System.Drawing.Size(350, 223)
@@ -656,7 +656,7 @@ Partial Class Form17
         '
         Me.Φωτο4PictureBox.BackColor = System.Drawing.Color.Gainsboro
         Me.Φωτο4PictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Φωτο4PictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True))
+        Me.Φωτο4PictureBox.DataBindings.Add("Image", Me.Ασκήσεις_Φωτοκουίζ_1BindingSource, "Φωτο4", True)
         Me.Φωτο4PictureBox.Location = New System.Drawing.Point(448, 478)
         Me.Φωτο4PictureBox.Name = "Φωτο4PictureBox"
         Me.Φωτο4PictureBox.Size = New System.Drawing.Size(350, 223)

@@ -19,6 +19,7 @@ Public Class Form17
         ' AddNew appends a blank row and makes it current, so the bound text boxes and pictures
         ' now edit it.
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.AddNew()
+        Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Button6.Enabled = False
         Button7.Enabled = True

@@ -458,7 +458,7 @@ Partial Class Form18
         '
         Me.ΕικόναPictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ΕικόναPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ΕικόναPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True))
+        Me.ΕικόναPictureBox.DataBindings.Add("Image", Me.Φωτοκουίζ_2BindingSource, "Εικόνα", True)
         Me.ΕικόναPictureBox.Location = New System.Drawing.Point(12, 345)
         Me.ΕικόναPictureBox.Name = "ΕικόναPictureBox"
         Me.ΕικόναPictureBox.Size = New System.Drawing.Size(950, 550)

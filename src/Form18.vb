@@ -193,6 +193,7 @@ Public Class Form18
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Button5.Enabled = False
         Button6.Enabled = True

@@ -198,6 +198,7 @@ Public Class Form19
         ' AddNew appends a blank row to the bound view and makes it current, so every bound text
         ' box, label, the picture and the grid selection now show that empty row.
         Me.Φωτοκουίζ_2BindingSource.AddNew()
+        Me.Φωτοκουίζ_2BindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         ' Button2.Enabled being true now marks an open new exercise; Button4 refuses to close the
         ' form while it stays true.

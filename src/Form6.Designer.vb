@@ -866,7 +866,7 @@ Partial Class Form6
         'Απάντηση_1CheckBox
         '
         Me.Απάντηση_1CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 1", True))
+        Me.Απάντηση_1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 1", True))
         Me.Απάντηση_1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_1CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_1CheckBox.Location = New System.Drawing.Point(1178, 305)
@@ -890,7 +890,7 @@ Partial Class Form6
         'Απάντηση_2CheckBox
         '
         Me.Απάντηση_2CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 2", True))
+        Me.Απάντηση_2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 2", True))
         Me.Απάντηση_2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_2CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_2CheckBox.Location = New System.Drawing.Point(1178, 403)
@@ -914,7 +914,7 @@ Partial Class Form6
         'Απάντηση_3CheckBox
         '
         Me.Απάντηση_3CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 3", True))
+        Me.Απάντηση_3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 3", True))
         Me.Απάντηση_3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_3CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_3CheckBox.Location = New System.Drawing.Point(1178, 492)
@@ -938,7 +938,7 @@ Partial Class Form6
         'Απάντηση_4CheckBox
         '
         Me.Απάντηση_4CheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.Απάντηση_4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 4", True))
+        Me.Απάντηση_4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource, "Απάντηση 4", True))
         Me.Απάντηση_4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.Απάντηση_4CheckBox.ForeColor = System.Drawing.Color.Red
         Me.Απάντηση_4CheckBox.Location = New System.Drawing.Point(1178, 586)

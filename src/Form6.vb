@@ -79,6 +79,7 @@ Public Class Form6
         ' The new row is closed by the EndEdit in Button2_Click.
         Me.Validate()
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Απάντηση_1Label.Visible = False
         Me.Απάντηση_2Label.Visible = False

@@ -657,7 +657,7 @@ Partial Class Form7
         '
         'PhotoPictureBox
         '
-        Me.PhotoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.Εισαγωγή_ΜαθητώνBindingSource, "Φωτο", True))
+        Me.PhotoPictureBox.DataBindings.Add("Image", Me.Εισαγωγή_ΜαθητώνBindingSource, "Φωτο", True)
         Me.PhotoPictureBox.Location = New System.Drawing.Point(39, 356)
         Me.PhotoPictureBox.Name = "PhotoPictureBox"
         Me.PhotoPictureBox.Size = New System.Drawing.Size(221, 181)

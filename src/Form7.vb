@@ -49,6 +49,7 @@ Public Class Form7
 
         Button1.Enabled = True
         Εισαγωγή_ΜαθητώνBindingSource.AddNew()
+        Εισαγωγή_ΜαθητώνBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
 
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
 

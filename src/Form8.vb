@@ -21,6 +21,7 @@ Public Class Form8
         Button2.Enabled = True
         ' The new row becomes current, so every bound text box now edits it.
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
+        Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Κωδικός_μαθητήTextBox.Focus.ToString()
     End Sub

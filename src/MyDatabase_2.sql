@@ -17,7 +17,7 @@ CREATE TABLE [Ασκήσεις Σωστού-Λάθους] (
     [Κωδικός] INTEGER PRIMARY KEY AUTOINCREMENT,
     [Ενότητα] TEXT, [Ομάδα] TEXT,
     [Ερώτηση 1] TEXT, [Ερώτηση 2] TEXT, [Ερώτηση 3] TEXT, [Ερώτηση 4] TEXT,
-    [Απάντηση 1] BOOLEAN, [Απάντηση 2] BOOLEAN, [Απάντηση 3] BOOLEAN, [Απάντηση 4] BOOLEAN
+    [Απάντηση 1] BOOLEAN NOT NULL DEFAULT 0, [Απάντηση 2] BOOLEAN NOT NULL DEFAULT 0, [Απάντηση 3] BOOLEAN NOT NULL DEFAULT 0, [Απάντηση 4] BOOLEAN NOT NULL DEFAULT 0
 );
 CREATE TABLE [Ασκήσεις αντιστοίχησης] (
     [Κωδικός άσκησης] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -30,13 +30,13 @@ CREATE TABLE [Ασκήσεις επιλογής του σωστού] (
     [Κωδικός  ερώτησης] INTEGER PRIMARY KEY AUTOINCREMENT,
     [Ενότητα] TEXT, [Ομάδα] TEXT,
     [Ερώτηση 1] TEXT, [Απάντηση 1α] TEXT, [Απάντηση 1β] TEXT, [Απάντηση 1γ] TEXT, [Απάντηση 1δ] TEXT,
-    [Έλεγχος 1α] BOOLEAN, [Έλεγχος 1β] BOOLEAN, [Έλεγχος 1γ] BOOLEAN, [Έλεγχος 1δ] BOOLEAN,
+    [Έλεγχος 1α] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 1β] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 1γ] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 1δ] BOOLEAN NOT NULL DEFAULT 0,
     [Ερώτηση 2] TEXT, [Απάντηση 2α] TEXT, [Απάντηση 2β] TEXT, [Απάντηση 2γ] TEXT, [Απάντηση 2δ] TEXT,
-    [Έλεγχος 2α] BOOLEAN, [Έλεγχος 2β] BOOLEAN, [Έλεγχος 2γ] BOOLEAN, [Έλεγχος 2δ] BOOLEAN,
+    [Έλεγχος 2α] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 2β] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 2γ] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 2δ] BOOLEAN NOT NULL DEFAULT 0,
     [Ερώτηση 3] TEXT, [Απάντηση 3α] TEXT, [Απάντηση 3β] TEXT, [Απάντηση 3γ] TEXT, [Απάντηση 3δ] TEXT,
-    [Έλεγχος 3α] BOOLEAN, [Έλεγχος 3β] BOOLEAN, [Έλεγχος 3γ] BOOLEAN, [Έλεγχος 3δ] BOOLEAN,
+    [Έλεγχος 3α] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 3β] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 3γ] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 3δ] BOOLEAN NOT NULL DEFAULT 0,
     [Ερώτηση 4] TEXT, [Απάντηση 4α] TEXT, [Απάντηση 4β] TEXT, [Απάντηση 4γ] TEXT, [Απάντηση 4δ] TEXT,
-    [Έλεγχος 4α] BOOLEAN, [Έλεγχος 4β] BOOLEAN, [Έλεγχος 4γ] BOOLEAN, [Έλεγχος 4δ] BOOLEAN
+    [Έλεγχος 4α] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 4β] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 4γ] BOOLEAN NOT NULL DEFAULT 0, [Έλεγχος 4δ] BOOLEAN NOT NULL DEFAULT 0
 );
 CREATE TABLE [Ασκήσεις συμπλήρωσης κενού] (
     [Κωδικός άσκησης] INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -24,12 +24,15 @@ Public Class _MyDatabase_2DataSet
                 End Using
             Next
         End Using
-        ' A new row's auto-numbered key stays below zero until the database gives it its own.
         For Each table As DataTable In Tables
-            For Each column As DataColumn In table.PrimaryKey
+            For Each column As DataColumn In table.Columns
+                ' A new row's auto-numbered key stays below zero until the database gives it its
+                ' own, and a new row's Yes/No answer is No.
                 If column.AutoIncrement Then
                     column.AutoIncrementSeed = -1
                     column.AutoIncrementStep = -1
+                ElseIf column.DataType Is GetType(Boolean) Then
+                    column.DefaultValue = False
                 End If
             Next
         Next
