@@ -139,7 +139,7 @@ Public Class ActivationForm
                 ' credentials are sent.
                 SmtpServer.Port = 587
                 SmtpServer.EnableSsl = True
-                SmtpServer.Host = "smtp.gmail.com"
+                SmtpServer.Host = My.Settings.SmtpHost
 
 
                 mail = New MailMessage()
