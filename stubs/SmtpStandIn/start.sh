@@ -19,8 +19,10 @@ mkdir -p "$run"
 
 # A self-signed certificate for localhost, kept in run/ and made once; Mono's SslStream loads the
 # .pfx (3DES/SHA1, which Mono's PKCS#12 reader understands) and its SmtpClient checks cert.pem.
+# The O= part makes each certificate's subject unique: cert-sync's BTLS store names files by the
+# subject's hash, and another CN=localhost certificate in the same HOME would overwrite this one.
 if [ ! -f "$run/cert.pfx" ]; then
-    openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=localhost \
+    openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/O=SmtpStandIn $(date +%s%N)/CN=localhost" \
         -addext "subjectAltName=DNS:localhost,IP:127.0.0.1" \
         -keyout "$run/key.pem" -out "$run/cert.pem" 2>/dev/null
     openssl pkcs12 -export -in "$run/cert.pem" -inkey "$run/key.pem" -out "$run/cert.pfx" \
