@@ -633,6 +633,7 @@ Partial Class Form11
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.BackgroundColor = System.Drawing.Color.Moccasin
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})
+        Me.Ασκήσεις_αντιστοίχησηςDataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.DataSource = Me.Ασκήσεις_αντιστοίχησηςBindingSource
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.Location = New System.Drawing.Point(18, 558)
         Me.Ασκήσεις_αντιστοίχησηςDataGridView.Name = "Ασκήσεις_αντιστοίχησηςDataGridView"

@@ -510,6 +510,7 @@ Partial Class Form15
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.BackgroundColor = System.Drawing.Color.Honeydew
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
+        Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.AllowUserToAddRows = False
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.DataSource = Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.Location = New System.Drawing.Point(0, 661)
         Me.Ασκήσεις_συμπλήρωσης_κενούDataGridView.Name = "Ασκήσεις_συμπλήρωσης_κενούDataGridView"

@@ -87,4 +87,14 @@ Public Class Form17
         End If
     End Sub
 
+    ''' <summary>
+    ''' Under Mono an image cell can't paint a row without a picture and throws; it shows no image.
+    ''' </summary>
+    Private Sub Ασκήσεις_Φωτοκουίζ_1DataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Ασκήσεις_Φωτοκουίζ_1DataGridView.CellFormatting
+        If e.Value Is DBNull.Value Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
+
 End Class

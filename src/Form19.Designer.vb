@@ -544,6 +544,7 @@ Partial Class Form19
         Me.Φωτοκουίζ_2DataGridView.BackgroundColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.Φωτοκουίζ_2DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Φωτοκουίζ_2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewImageColumn1, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24})
+        Me.Φωτοκουίζ_2DataGridView.AllowUserToAddRows = False
         Me.Φωτοκουίζ_2DataGridView.DataSource = Me.Φωτοκουίζ_2BindingSource
         Me.Φωτοκουίζ_2DataGridView.Location = New System.Drawing.Point(12, 721)
         Me.Φωτοκουίζ_2DataGridView.Name = "Φωτοκουίζ_2DataGridView"

@@ -504,4 +504,14 @@ Public Class Form19
         Κενό5Label1.Top = 607
     End Sub
 
+    ''' <summary>
+    ''' Under Mono an image cell can't paint a row without a picture and throws; it shows no image.
+    ''' </summary>
+    Private Sub Φωτοκουίζ_2DataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles Φωτοκουίζ_2DataGridView.CellFormatting
+        If e.Value Is DBNull.Value Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
+
 End Class

@@ -564,6 +564,7 @@ Partial Class Form8
         Me.Εισαγωγή_εξέτασηςDataGridView.BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.Εισαγωγή_εξέτασηςDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Εισαγωγή_εξέτασηςDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.Ενότητα, Me.Ομάδα, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
+        Me.Εισαγωγή_εξέτασηςDataGridView.AllowUserToAddRows = False
         Me.Εισαγωγή_εξέτασηςDataGridView.DataSource = Me.Εισαγωγή_εξέτασηςBindingSource
         Me.Εισαγωγή_εξέτασηςDataGridView.Location = New System.Drawing.Point(403, 188)
         Me.Εισαγωγή_εξέτασηςDataGridView.Name = "Εισαγωγή_εξέτασηςDataGridView"

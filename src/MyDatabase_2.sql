@@ -1,4 +1,6 @@
 -- Schema of the program's database, applied when the database file is new.
+-- Scores and marker positions are kept as text: Mono's bindings can't turn an empty text box
+-- into an empty number, so a form with one could never be closed.
 CREATE TABLE [Εισαγωγή Μαθητών] (
     [Κωδικός μαθητή] TEXT PRIMARY KEY,
     [Επώνυμο] TEXT, [Όνομα] TEXT, [Πατρώνυμο] TEXT, [Τάξη] TEXT, [Φωτο] BLOB, [Email] TEXT, [Phone] TEXT,
@@ -9,9 +11,9 @@ CREATE TABLE [Εισαγωγή Μαθητών] (
 CREATE TABLE [Εισαγωγή εξέτασης] (
     [Κωδικός εξέτασης] INTEGER PRIMARY KEY AUTOINCREMENT,
     [Κωδικός μαθητή] TEXT, [Επώνυμο] TEXT, [Όνομα] TEXT, [Ημερομηνία] DATETIME, [Ενότητα] TEXT, [Ομάδα] TEXT,
-    [Σωστό-Λάθος] INTEGER, [Αντιστοίχηση] INTEGER, [Επιλογή σωστού] INTEGER, [Συμπλήρωση κενού] INTEGER,
-    [Φωτοκουίζ 1] INTEGER, [Φωτοκουίζ 2] INTEGER,
-    [Προφορική εξέταση] INTEGER, [Γραπτό διαγώνισμα] INTEGER, [Γραπτό τέστ] INTEGER
+    [Σωστό-Λάθος] TEXT, [Αντιστοίχηση] TEXT, [Επιλογή σωστού] TEXT, [Συμπλήρωση κενού] TEXT,
+    [Φωτοκουίζ 1] TEXT, [Φωτοκουίζ 2] TEXT,
+    [Προφορική εξέταση] TEXT, [Γραπτό διαγώνισμα] TEXT, [Γραπτό τέστ] TEXT
 );
 CREATE TABLE [Ασκήσεις Σωστού-Λάθους] (
     [Κωδικός] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -57,6 +59,6 @@ CREATE TABLE [Φωτοκουίζ 2] (
     [Ενότητα] TEXT, [Ομάδα] TEXT, [Εικόνα] BLOB, [Όνομα εικόνας] TEXT,
     [Απάντηση1] TEXT, [Απάντηση2] TEXT, [Απάντηση3] TEXT, [Απάντηση4] TEXT, [Απάντηση5] TEXT,
     [Κενό1] TEXT, [Κενό2] TEXT, [Κενό3] TEXT, [Κενό4] TEXT, [Κενό5] TEXT,
-    [PosX1] INTEGER, [PosY1] INTEGER, [PosX2] INTEGER, [PosY2] INTEGER, [PosX3] INTEGER,
-    [PosY3] INTEGER, [PosX4] INTEGER, [PosY4] INTEGER, [PosX5] INTEGER, [PosY5] INTEGER
+    [PosX1] TEXT, [PosY1] TEXT, [PosX2] TEXT, [PosY2] TEXT, [PosX3] TEXT,
+    [PosY3] TEXT, [PosX4] TEXT, [PosY4] TEXT, [PosX5] TEXT, [PosY5] TEXT
 );

@@ -25,6 +25,8 @@ Public Module Ui
                                               item()
                                           Next
                                       End Sub)
+                ' The program's database file goes into this run's fresh HOME.
+                AppDomain.CurrentDomain.SetData("DataDirectory", Environment.GetEnvironmentVariable("HOME"))
                 uiThread.IsBackground = True
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.Start()
@@ -61,6 +63,25 @@ Public Module Ui
         Pump()
         My.Settings.Reset()
     End Sub
+
+    ''' <summary>
+    ''' Types into the control bound to the column and pushes it into the row, as leaving the control
+    ''' would (Mono's EndEdit doesn't pull bound values).
+    ''' </summary>
+    Public Sub Enter(ByVal form As Control, ByVal column As String, ByVal text As String)
+        Dim box As TextBox = TextBoxOf(form, column)
+        box.Text = text
+        box.DataBindings("Text").WriteValue()
+    End Sub
+
+    Private Function TextBoxOf(ByVal parent As Control, ByVal column As String) As TextBox
+        For Each c As Control In parent.Controls
+            If TypeOf c Is TextBox AndAlso c.DataBindings("Text") IsNot Nothing AndAlso c.DataBindings("Text").BindingMemberInfo.BindingField = column Then Return c
+            Dim inner As TextBox = TextBoxOf(c, column)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>The open form of the given type, or Nothing.</summary>
     Public Function Open(Of T As Form)() As T

@@ -1,0 +1,236 @@
+Imports System.Linq
+Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
+
+''' <summary>
+''' Issue 3's jobs: the students, exam records and exercise screens, opened from Form1 as the
+''' program opens them, saving into this run's fresh database.
+''' </summary>
+Public Class EditingTests
+
+    Public Sub New()
+        Ui.Run(AddressOf Ui.Fresh)
+    End Sub
+
+    ''' <summary>Shows Form1 and clicks its button for the screen; returns the screen.</summary>
+    Private Shared Function Screen(Of T As Form)(ByVal button As Func(Of Form1, Button)) As T
+        My.MyProject.Forms.Form1.Show()
+        button(My.MyProject.Forms.Form1).PerformClick()
+        Ui.Pump()
+        Return Ui.Open(Of T)()
+    End Function
+
+    ''' <summary>The table as a fresh Fill returns it.</summary>
+    Private Shared Function Stored(ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable)) As DataRow()
+        Dim data As New _MyDatabase_2DataSet()
+        Dim table As DataTable = fill(data)
+        Return table.Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    Private Shared Function Students() As DataRow()
+        Return Stored(Function(d)
+                          Call New Εισαγωγή_ΜαθητώνTableAdapter().Fill(d.Εισαγωγή_Μαθητών)
+                          Return d.Εισαγωγή_Μαθητών
+                      End Function)
+    End Function
+
+    ''' <summary>Puts a student in the database through the adapters, as an earlier save would.</summary>
+    Private Shared Sub EarlierStudent(ByVal id As String)
+        Dim data As New _MyDatabase_2DataSet()
+        data.Εισαγωγή_Μαθητών.Rows.Add(id, "Earlier", "Student", Nothing, "A1")
+        Dim manager As New TableAdapterManager With {.Εισαγωγή_ΜαθητώνTableAdapter = New Εισαγωγή_ΜαθητώνTableAdapter()}
+        manager.UpdateAll(data)
+    End Sub
+
+    <Fact>
+    Public Sub StudentIsSavedAndFoundByItsThreeValues()
+        Ui.Run(Sub()
+                   EarlierStudent("S-earlier")
+                   Dim form As Form7 = Screen(Of Form7)(Function(main) main.Button1)
+                   form.Button2.PerformClick()
+                   Ui.Enter(form, "Κωδικός μαθητή", "S-7")
+                   Ui.Enter(form, "Επώνυμο", "Papadopoulos")
+                   Ui.Enter(form, "Όνομα", "Nikos")
+                   Ui.Enter(form, "Τάξη", "B2")
+                   Assert.Empty(Ui.Messages(Sub() form.Button3.PerformClick()))
+                   Dim saved As DataRow = Students().Single(Function(r) r("Κωδικός μαθητή").Equals("S-7"))
+                   Assert.Equal({"Papadopoulos", "Nikos", "B2"}, {saved("Επώνυμο"), saved("Όνομα"), saved("Τάξη")})
+                   Assert.Equal("Earlier", Students().Single(Function(r) r("Κωδικός μαθητή").Equals("S-earlier"))("Επώνυμο"))
+
+                   form.ΕπώνυμοToolStripTextBox.Text = "Papadopoulos"
+                   form.ΌνομαToolStripTextBox.Text = "Nikos"
+                   form.ΤάξηToolStripTextBox.Text = "B2"
+                   form.FillByStudentToolStripButton.PerformClick()
+                   Assert.Equal("S-7", Assert.Single(form._MyDatabase_2DataSet.Εισαγωγή_Μαθητών.Rows.Cast(Of DataRow)())("Κωδικός μαθητή"))
+                   form.ΤάξηToolStripTextBox.Text = "A1"
+                   form.FillByStudentToolStripButton.PerformClick()
+                   Assert.Empty(form._MyDatabase_2DataSet.Εισαγωγή_Μαθητών.Rows)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StudentWithoutIdIsNotSaved()
+        Ui.Run(Sub()
+                   Dim before As Integer = Students().Length
+                   Dim form As Form7 = Screen(Of Form7)(Function(main) main.Button1)
+                   form.Button2.PerformClick()
+                   Ui.Enter(form, "Επώνυμο", "Nobody")
+                   Assert.Equal({"Please enter ID Student!"}, Ui.Messages(Sub() form.Button3.PerformClick()))
+                   Assert.Equal(before, Students().Length)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExamRecordIsSavedWithItsKeyExportedAndGuardedOnExit()
+        Ui.Run(Sub()
+                   Dim form As Form8 = Screen(Of Form8)(Function(main) main.Button2)
+                   form.Button1.PerformClick()
+                   Ui.Enter(form, "Κωδικός μαθητή", "S-8")
+                   Assert.Equal({"Please save new entry!"}, Ui.Messages(Sub() form.Button3.PerformClick()))
+                   Assert.False(form.IsDisposed)
+                   form.Button2.PerformClick()
+                   Dim saved As DataRow = form._MyDatabase_2DataSet.Εισαγωγή_εξέτασης.Rows.Cast(Of DataRow)().Single(Function(r) r("Κωδικός μαθητή").Equals("S-8"))
+                   Assert.True(CLng(saved("Κωδικός εξέτασης")) > 0)
+
+                   Dim shown As List(Of String) = Ui.Messages(Sub() form.Button4.PerformClick(), DialogResult.No)
+                   Assert.StartsWith("Export Complete!", Assert.Single(shown))
+                   Using book As New ClosedXML.Excel.XLWorkbook("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
+                       Dim sheet = book.Worksheet(1)
+                       Dim grid As DataGridView = form.Εισαγωγή_εξέτασηςDataGridView
+                       For c As Integer = 1 To grid.ColumnCount
+                           Assert.Equal(grid.Columns(c - 1).HeaderText, sheet.Cell(1, c).GetString())
+                           Assert.Equal(Convert.ToString(grid(c - 1, 0).Value), Convert.ToString(sheet.Cell(2, c).Value))
+                       Next
+                   End Using
+                   form.Button3.PerformClick()
+                   Ui.Pump()
+                   Assert.True(form.IsDisposed)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Inserts an exercise on the screen, refuses to close it unsaved, fills it in, saves it, and checks
+    ''' that a fresh Fill returns it; returns the screen, still open after the save.
+    ''' </summary>
+    Private Shared Function SavesExercise(Of T As Form)(ByVal button As Func(Of Form1, Button), ByVal insert As Func(Of T, Button), ByVal save As Func(Of T, Button), ByVal exitButton As Func(Of T, Button), ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable), Optional ByVal fillIn As Action(Of T) = Nothing) As T
+        Dim form As T = Screen(Of T)(button)
+        Dim course As String = "Course " & GetType(T).Name
+        insert(form).PerformClick()
+        Ui.Enter(form, "Ενότητα", course)
+        Ui.Enter(form, "Ομάδα", "Chapter 1")
+        If fillIn IsNot Nothing Then fillIn(form)
+        Assert.Single(Ui.Messages(Sub() exitButton(form).PerformClick()))
+        Assert.False(form.IsDisposed)
+        save(form).PerformClick()
+        Assert.Equal("Chapter 1", Stored(fill).Single(Function(r) r("Ενότητα").Equals(course))("Ομάδα"))
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub PairingExerciseIsSaved()
+        Ui.Run(Sub() SavesExercise(Of Form11)(Function(m) m.Button3, Function(f) f.Button1, Function(f) f.Button2, Function(f) f.Button4,
+                                              Function(d)
+                                                  Call New Ασκήσεις_αντιστοίχησηςTableAdapter().Fill(d.Ασκήσεις_αντιστοίχησης)
+                                                  Return d.Ασκήσεις_αντιστοίχησης
+                                              End Function))
+    End Sub
+
+    <Fact>
+    Public Sub MultipleChoiceExerciseIsSavedWithItsRightAnswer()
+        Ui.Run(Sub()
+                   SavesExercise(Of Form13)(Function(m) m.Button4, Function(f) f.Button1, Function(f) f.Button2, Function(f) f.Button4,
+                                            Function(d)
+                                                Call New Ασκήσεις_επιλογής_του_σωστούTableAdapter().Fill(d.Ασκήσεις_επιλογής_του_σωστού)
+                                                Return d.Ασκήσεις_επιλογής_του_σωστού
+                                            End Function,
+                                            Sub(f)
+                                                f.Έλεγχος_1βCheckBox.Checked = True
+                                                f.Έλεγχος_1βCheckBox.DataBindings("Checked").WriteValue()
+                                            End Sub)
+                   Dim saved As DataRow = Stored(Function(d)
+                                                     Call New Ασκήσεις_επιλογής_του_σωστούTableAdapter().Επιλογή_ενότητας_ομάδας(d.Ασκήσεις_επιλογής_του_σωστού, "Course Form13", "Chapter 1")
+                                                     Return d.Ασκήσεις_επιλογής_του_σωστού
+                                                 End Function).Single()
+                   Assert.Equal(New Object() {False, True, False, False}, {saved("Έλεγχος 1α"), saved("Έλεγχος 1β"), saved("Έλεγχος 1γ"), saved("Έλεγχος 1δ")})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WordCompletionExerciseIsSaved()
+        Ui.Run(Sub() SavesExercise(Of Form15)(Function(m) m.Button5, Function(f) f.Button1, Function(f) f.Button2, Function(f) f.Button4,
+                                              Function(d)
+                                                  Call New Ασκήσεις_συμπλήρωσης_κενούTableAdapter().Fill(d.Ασκήσεις_συμπλήρωσης_κενού)
+                                                  Return d.Ασκήσεις_συμπλήρωσης_κενού
+                                              End Function))
+    End Sub
+
+    <Fact>
+    Public Sub PhotoQuiz1ExerciseIsSaved()
+        Ui.Run(Sub() SavesExercise(Of Form17)(Function(m) m.Button6, Function(f) f.Button6, Function(f) f.Button7, Function(f) f.Button5,
+                                              Function(d)
+                                                  Call New Ασκήσεις_Φωτοκουίζ_1TableAdapter().Fill(d.Ασκήσεις_Φωτοκουίζ_1)
+                                                  Return d.Ασκήσεις_Φωτοκουίζ_1
+                                              End Function))
+    End Sub
+
+    <Fact>
+    Public Sub PhotoQuiz2ExerciseIsSavedWithItsMarkerPositions()
+        Ui.Run(Sub()
+                   Dim form As Form19 = SavesExercise(Of Form19)(Function(m) m.Button7, Function(f) f.Button1, Function(f) f.Button2, Function(f) f.Button4,
+                       Function(d)
+                           Call New Φωτοκουίζ_2TableAdapter().Fill(d.Φωτοκουίζ_2)
+                           Return d.Φωτοκουίζ_2
+                       End Function,
+                       Sub(f)
+                           ' The user drags each marker by (20, 10) from its place in the column.
+                           For Each marker As Label In Markers(f)
+                               Raise(marker, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                               Raise(marker, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 25, 15, 0))
+                               Raise(marker, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 25, 15, 0))
+                           Next
+                           Assert.Equal({"1133", "374"}, {f.PosX1Label1.Text, f.PosY1Label1.Text})
+                       End Sub)
+                   Dim saved As DataRow = Stored(Function(d)
+                                                     Call New Φωτοκουίζ_2TableAdapter().Select1(d.Φωτοκουίζ_2, "Course Form19", "Chapter 1")
+                                                     Return d.Φωτοκουίζ_2
+                                                 End Function).Single()
+                   Assert.Equal(New Object() {"1133", "374", "1133", "617"}, {saved("PosX1"), saved("PosY1"), saved("PosX5"), saved("PosY5")})
+
+                   form.Φωτοκουίζ_2BindingSource.Position = form.Φωτοκουίζ_2BindingSource.Find("Κωδικός", saved("Κωδικός"))
+                   For Each marker As Label In Markers(form)
+                       marker.Location = Point.Empty
+                   Next
+                   form.Button5.PerformClick()
+                   Assert.Equal(New Point(1133, 374), form.Κενό1Label1.Location)
+                   Assert.Equal(New Point(1133, 617), form.Κενό5Label1.Location)
+               End Sub)
+    End Sub
+
+    Private Shared Function Markers(ByVal form As Form19) As Label()
+        Return {form.Κενό1Label1, form.Κενό2Label1, form.Κενό3Label1, form.Κενό4Label1, form.Κενό5Label1}
+    End Function
+
+    ''' <summary>Raises a mouse event on the control, as a real mouse would.</summary>
+    Private Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As MouseEventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    <Fact>
+    Public Sub UpdateAllWritesInsertsUpdatesAndDeletes()
+        Dim data As New _MyDatabase_2DataSet()
+        Dim table As DataTable = data.Ασκήσεις_συμπλήρωσης_κενού
+        Dim manager As New TableAdapterManager With {.Ασκήσεις_συμπλήρωσης_κενούTableAdapter = New Ασκήσεις_συμπλήρωσης_κενούTableAdapter()}
+        Dim kept As DataRow = table.Rows.Add(Nothing, "UpdateAll", "kept")
+        Dim dropped As DataRow = table.Rows.Add(Nothing, "UpdateAll", "dropped")
+        Assert.Equal(2, manager.UpdateAll(data))
+        ' The inserted rows took the database's keys, so they can be changed without a refill.
+        kept("Ερώτηση 1") = "changed"
+        dropped.Delete()
+        Assert.Equal(2, manager.UpdateAll(data))
+        Dim fresh As New _MyDatabase_2DataSet()
+        manager.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Επιλογή_ενότητας_ομάδας(fresh.Ασκήσεις_συμπλήρωσης_κενού, "UpdateAll", "kept")
+        Assert.Equal("changed", Assert.Single(fresh.Ασκήσεις_συμπλήρωσης_κενού.Rows.Cast(Of DataRow)())("Ερώτηση 1"))
+        manager.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Επιλογή_ενότητας_ομάδας(fresh.Ασκήσεις_συμπλήρωσης_κενού, "UpdateAll", "dropped")
+        Assert.Empty(fresh.Ασκήσεις_συμπλήρωσης_κενού.Rows)
+    End Sub
+
+End Class
