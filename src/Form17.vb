@@ -78,6 +78,14 @@ Public Class Form17
         Φωτο4PictureBox.ImageLocation = Me.OpenFileDialog4.FileName
     End Sub
 
+    ''' <summary>
+    ''' Under Mono the picture loads in the background and the binding never takes it from the picture
+    ''' box on its own, so it is written into the row once loaded.
+    ''' </summary>
+    Private Sub PictureBox_LoadCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles Φωτο1PictureBox.LoadCompleted, Φωτο2PictureBox.LoadCompleted, Φωτο3PictureBox.LoadCompleted, Φωτο4PictureBox.LoadCompleted
+        CType(sender, PictureBox).DataBindings("Image").WriteValue()
+    End Sub
+
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Button7 is enabled only between starting a new exercise and saving it.
         If Button7.Enabled Then

@@ -282,6 +282,14 @@ Public Class Form19
     Private Sub OpenFileDialog1_FileOk(sender As Object, e As CancelEventArgs) Handles OpenFileDialog1.FileOk
         ΕικόναPictureBox.ImageLocation = OpenFileDialog1.FileName
     End Sub
+
+    ''' <summary>
+    ''' Under Mono the picture loads in the background and the binding never takes it from the picture
+    ''' box on its own, so it is written into the row once loaded.
+    ''' </summary>
+    Private Sub PictureBox_LoadCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles ΕικόναPictureBox.LoadCompleted
+        CType(sender, PictureBox).DataBindings("Image").WriteValue()
+    End Sub
     ''' <summary>
     ''' Records the grab point inside marker 1. Windows captures the mouse for the pressed control,
     ''' so later MouseMove events keep arriving at this label even when the cursor runs ahead of it.

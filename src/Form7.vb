@@ -43,6 +43,14 @@ Public Class Form7
 
     End Sub
 
+    ''' <summary>
+    ''' Under Mono the picture loads in the background and the binding never takes it from the picture
+    ''' box on its own, so it is written into the row once loaded.
+    ''' </summary>
+    Private Sub PictureBox_LoadCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles PhotoPictureBox.LoadCompleted
+        CType(sender, PictureBox).DataBindings("Image").WriteValue()
+    End Sub
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Me.Validate()

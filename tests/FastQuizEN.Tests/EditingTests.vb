@@ -164,12 +164,45 @@ Public Class EditingTests
     End Sub
 
     <Fact>
-    Public Sub PhotoQuiz1ExerciseIsSaved()
-        Ui.Run(Sub() SavesExercise(Of Form17)(Function(m) m.Button6, Function(f) f.Button6, Function(f) f.Button7, Function(f) f.Button5,
-                                              Function(d)
-                                                  Call New Ασκήσεις_Φωτοκουίζ_1TableAdapter().Fill(d.Ασκήσεις_Φωτοκουίζ_1)
-                                                  Return d.Ασκήσεις_Φωτοκουίζ_1
-                                              End Function))
+    Public Sub PhotoQuiz1ExerciseIsSavedWithItsFourPictures()
+        Ui.Run(Sub()
+                   SavesExercise(Of Form17)(Function(m) m.Button6, Function(f) f.Button6, Function(f) f.Button7, Function(f) f.Button5,
+                                            Function(d)
+                                                Call New Ασκήσεις_Φωτοκουίζ_1TableAdapter().Fill(d.Ασκήσεις_Φωτοκουίζ_1)
+                                                Return d.Ασκήσεις_Φωτοκουίζ_1
+                                            End Function,
+                                            Sub(f)
+                                                Choose(f.OpenFileDialog1, f.Φωτο1PictureBox)
+                                                Choose(f.OpenFileDialog2, f.Φωτο2PictureBox)
+                                                Choose(f.OpenFileDialog3, f.Φωτο3PictureBox)
+                                                Choose(f.OpenFileDialog4, f.Φωτο4PictureBox)
+                                            End Sub)
+                   Dim saved As DataRow = Stored(Function(d)
+                                                     Call New Ασκήσεις_Φωτοκουίζ_1TableAdapter().Επιλογή_ενότητας_ομάδας(d.Ασκήσεις_Φωτοκουίζ_1, "Course Form17", "Chapter 1")
+                                                     Return d.Ασκήσεις_Φωτοκουίζ_1
+                                                 End Function).Single()
+                   For Each column As String In {"Φωτο1", "Φωτο2", "Φωτο3", "Φωτο4"}
+                       Using picture As Image = Image.FromStream(New IO.MemoryStream(CType(saved(column), Byte())))
+                           Assert.Equal(New Size(3, 2), picture.Size)
+                       End Using
+                   Next
+               End Sub)
+    End Sub
+
+    ''' <summary>Picks a picture in the screen's file dialog, as the user does, and waits for it to load.</summary>
+    Private Shared Sub Choose(ByVal dialog As OpenFileDialog, ByVal box As PictureBox)
+        Dim file As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "picture.png")
+        Using picture As New Bitmap(3, 2)
+            picture.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        dialog.FileName = file
+        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, {New ComponentModel.CancelEventArgs()})
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        Do While box.Image Is Nothing AndAlso Date.Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Ui.Pump()
     End Sub
 
     <Fact>
