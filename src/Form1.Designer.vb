@@ -37,6 +37,12 @@ Partial Class Form1
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Button13 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -192,11 +198,83 @@ Partial Class Form1
         Me.Button7.Text = "PHOTOQUIZ 2 UPDATE"
         Me.Button7.UseVisualStyleBackColor = True
         '
+        'Button8
+        '
+        Me.Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button8.ForeColor = System.Drawing.Color.Red
+        Me.Button8.Location = New System.Drawing.Point(410, 160)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(360, 40)
+        Me.Button8.TabIndex = 15
+        Me.Button8.Text = "TRUE-FALSE EXAMS"
+        Me.Button8.UseVisualStyleBackColor = True
+        '
+        'Button9
+        '
+        Me.Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button9.ForeColor = System.Drawing.Color.Red
+        Me.Button9.Location = New System.Drawing.Point(410, 210)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(360, 40)
+        Me.Button9.TabIndex = 16
+        Me.Button9.Text = "PAIRING EXAMS"
+        Me.Button9.UseVisualStyleBackColor = True
+        '
+        'Button10
+        '
+        Me.Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button10.ForeColor = System.Drawing.Color.Red
+        Me.Button10.Location = New System.Drawing.Point(410, 260)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(360, 40)
+        Me.Button10.TabIndex = 17
+        Me.Button10.Text = "MULTIPLE CHOICE EXAMS"
+        Me.Button10.UseVisualStyleBackColor = True
+        '
+        'Button11
+        '
+        Me.Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button11.ForeColor = System.Drawing.Color.Red
+        Me.Button11.Location = New System.Drawing.Point(410, 310)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(360, 40)
+        Me.Button11.TabIndex = 18
+        Me.Button11.Text = "WORD COMPLETION EXAMS"
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'Button12
+        '
+        Me.Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button12.ForeColor = System.Drawing.Color.Red
+        Me.Button12.Location = New System.Drawing.Point(410, 360)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(360, 40)
+        Me.Button12.TabIndex = 19
+        Me.Button12.Text = "PHOTOQUIZ 1"
+        Me.Button12.UseVisualStyleBackColor = True
+        '
+        'Button13
+        '
+        Me.Button13.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.Button13.ForeColor = System.Drawing.Color.Red
+        Me.Button13.Location = New System.Drawing.Point(410, 410)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(360, 40)
+        Me.Button13.TabIndex = 20
+        Me.Button13.Text = "PHOTOQUIZ 2"
+        Me.Button13.UseVisualStyleBackColor = True
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 530)
+        Me.Controls.Add(Me.Button13)
+        Me.Controls.Add(Me.Button12)
+        Me.Controls.Add(Me.Button11)
+        Me.Controls.Add(Me.Button10)
+        Me.Controls.Add(Me.Button9)
+        Me.Controls.Add(Me.Button8)
         Me.Controls.Add(Me.Button7)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Button5)
@@ -234,4 +312,10 @@ Partial Class Form1
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
 End Class

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form12
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1635,4 +1651,73 @@ Partial Class Form12
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents _MyDatabase_2DataSet As FastQuizEN._MyDatabase_2DataSet
+    Friend WithEvents Ασκήσεις_επιλογής_του_σωστούBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Ασκήσεις_επιλογής_του_σωστούTableAdapter As FastQuizEN._MyDatabase_2DataSetTableAdapters.Ασκήσεις_επιλογής_του_σωστούTableAdapter
+    Friend WithEvents TableAdapterManager As FastQuizEN._MyDatabase_2DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Εισαγωγή_εξέτασηςTableAdapter As FastQuizEN._MyDatabase_2DataSetTableAdapters.Εισαγωγή_εξέτασηςTableAdapter
+    Friend WithEvents Έλεγχος_1αCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_1βCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_1γCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_1δCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_2αCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_2βCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_2γCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_2δCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_3αCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_3βCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_3γCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_3δCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_4αCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_4βCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_4γCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Έλεγχος_4δCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Εισαγωγή_εξέτασηςBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Κωδικός_μαθητήTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ΕπώνυμοTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ΌνομαTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ΗμερομηνίαDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Εισαγωγή_εξέτασηςBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Επιλογή_ενότητας_ομάδαςToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents ΕνότηταToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ΕνότηταToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ΟμάδαToolStripLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ΟμάδαToolStripTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents Επιλογή_ενότητας_ομάδαςToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
 End Class

@@ -43,12 +43,14 @@ Partial Public Class Form12
     Friend WithEvents ΟμάδαLabel3 As System.Windows.Forms.Label
     Friend WithEvents ΕνότηταLabel1 As System.Windows.Forms.Label
     Friend WithEvents ΟμάδαLabel1 As System.Windows.Forms.Label
+    Dim xrm As String
+    Dim eps1, eps2, eps3, eps4, sumeps As Integer
 
     ''' <summary>
     ''' Loads both tables, hides the answer key and the copied section and group labels, and locks
     ''' submission until Button1 has added a record.
     ''' </summary>
-    Private Sub Form12_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form12_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
         Me.Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
 
@@ -89,7 +91,7 @@ Partial Public Class Form12
     End Sub
 
 
-    Private Sub Επιλογή_ενότητας_ομάδαςToolStripButton_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Επιλογή_ενότητας_ομάδαςToolStripButton_Click_1(sender As System.Object, e As System.EventArgs) Handles Επιλογή_ενότητας_ομάδαςToolStripButton.Click
         Try
             ' Runs the parameterised query with the toolbar text boxes as section and group. If it
             ' fails, only the message is shown, and the reset below still runs on whatever rows
@@ -154,7 +156,7 @@ Partial Public Class Form12
     ''' Starts a new attempt: ends validation, adds a blank exam row through the binding source, and
     ''' writes pending changes. It then resets the screen the same way the filter button does.
     ''' </summary>
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Me.Validate()
         ' AddNew makes the blank row current, so the student and result fields edit this new
         ' record until Button2 saves it.
@@ -217,7 +219,7 @@ Partial Public Class Form12
         Me.AutoScrollPosition = New System.Drawing.Point(0, 0)
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
         ' The checks run in order and stop at the first failure, so only one message shows per
         ' click and nothing is scored or saved until all pass.
@@ -316,7 +318,7 @@ Partial Public Class Form12
     ''' Replaces both the start time and the running count. The prompt offers the currently shown
     ''' time as its default.
     ''' </summary>
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         ' InputBox returns an empty string when cancelled, which Button3 then treats as having no
         ' time set.
         xrm = InputBox("Change Time:", "Introduction New Time", Label2.Text)
@@ -328,7 +330,7 @@ Partial Public Class Form12
     ''' Starts the countdown only when a time exists. Otherwise it keeps the timer stopped and
     ''' prompts again, but does not start the timer even after a value is entered.
     ''' </summary>
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         If xrm = "" Then 'δευτερόλεπτα
             Timer1.Enabled = False
             MsgBox("Please enter new time!")
@@ -380,7 +382,7 @@ Partial Public Class Form12
     ''' <summary>
     ''' Stops the timer so it does not keep ticking while the form closes.
     ''' </summary>
-    Private Sub Form12_Close(sender As System.Object, e As System.EventArgs)
+    Private Sub Form12_Close(sender As System.Object, e As System.EventArgs) Handles MyBase.FormClosed
         Timer1.Enabled = False
     End Sub
 
