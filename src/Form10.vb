@@ -164,6 +164,9 @@ Public Class Form10
                         'values
                         ΕνότηταLabel3.Text = ΕνότηταLabel2.Text
                         ΟμάδαLabel3.Text = ΟμάδαLabel2.Text
+                        ΑντιστοίχησηLabel2.DataBindings("Text").WriteValue() ' Under Mono, EndEdit doesn't pull a Label's value into the row.
+                        ΕνότηταLabel3.DataBindings("Text").WriteValue()
+                        ΟμάδαLabel3.DataBindings("Text").WriteValue()
                         'save_exetasih
                         Me.Validate()
                         ' EndEdit commits the current exam row's pending edit so that UpdateAll

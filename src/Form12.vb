@@ -261,6 +261,9 @@ Partial Public Class Form12
                                     Επιλογή_σωστούLabel2.Text = sumeps
                                     ΕνότηταLabel3.Text = ΕνότηταLabel2.Text
                                     ΟμάδαLabel3.Text = ΟμάδαLabel2.Text
+                                    Επιλογή_σωστούLabel2.DataBindings("Text").WriteValue() ' Under Mono, EndEdit doesn't pull a Label's value into the row.
+                                    ΕνότηταLabel3.DataBindings("Text").WriteValue()
+                                    ΟμάδαLabel3.DataBindings("Text").WriteValue()
 
                                     ' Runs after the score and the section and group copies are
                                     ' set in their labels. Validate and EndEdit commit the current

@@ -141,6 +141,9 @@ Public Class Form14
             ΟμάδαLabel3.Visible = True
             ΕνότηταLabel3.Text = ΕνότηταLabel2.Text
             ΟμάδαLabel3.Text = ΟμάδαLabel2.Text
+            Συμπλήρωση_κενούLabel1.DataBindings("Text").WriteValue() ' Under Mono, EndEdit doesn't pull a Label's value into the row.
+            ΕνότηταLabel3.DataBindings("Text").WriteValue()
+            ΟμάδαLabel3.DataBindings("Text").WriteValue()
 
             ' EndEdit closes the current row's edit before UpdateAll sends inserts and updates to
             ' the database.

@@ -157,6 +157,9 @@ Public Class Form16
             Φωτοκουίζ_1Label1.Text = sumftq
             ΕνότηταLabel3.Text = ΕνότηταLabel1.Text
             ΟμάδαLabel3.Text = ΟμάδαLabel1.Text
+            Φωτοκουίζ_1Label1.DataBindings("Text").WriteValue() ' Under Mono, EndEdit doesn't pull a Label's value into the row.
+            ΕνότηταLabel3.DataBindings("Text").WriteValue()
+            ΟμάδαLabel3.DataBindings("Text").WriteValue()
             Me.Validate()   'Επικύρωση τρέχουσας εγγραφής
             Me.Εισαγωγή_εξέτασηςBindingSource.EndEdit()  'Ενημέρωση ΕμφάνισηςΔεσμευτικής Πηγής με τα πεδία της εγγραφής
             Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)  'Αποθήκευση σε "Μόνιμη" Μνήμη 

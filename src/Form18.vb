@@ -308,6 +308,9 @@ Public Class Form18
                 Φωτοκουίζ_2Label1.Text = sumftqz
                 ΕνότηταLabel3.Text = ΕνότηταLabel1.Text
                 ΟμάδαLabel3.Text = ΟμάδαLabel1.Text
+                Φωτοκουίζ_2Label1.DataBindings("Text").WriteValue() ' Under Mono, EndEdit doesn't pull a Label's value into the row.
+                ΕνότηταLabel3.DataBindings("Text").WriteValue()
+                ΟμάδαLabel3.DataBindings("Text").WriteValue()
 
                 ' The score label and the course and chapter labels are bound to the exam row.
                 ' Validate and EndEdit commit the current row before UpdateAll writes it.

@@ -212,6 +212,9 @@ Public Class Form6
                     ' score belongs to.
                     Me.ΕνότηταLabel3.Text = Me.ΕνότηταLabel2.Text
                     Me.ΟμάδαLabel3.Text = Me.ΟμάδαLabel2.Text
+                    Me.Σωστό_ΛάθοςLabel2.DataBindings("Text").WriteValue() ' Under Mono, EndEdit doesn't pull a Label's value into the row.
+                    Me.ΕνότηταLabel3.DataBindings("Text").WriteValue()
+                    Me.ΟμάδαLabel3.DataBindings("Text").WriteValue()
                     ' EndEdit commits the bound edits to the current exam row. UpdateAll then
                     ' sends them to the database with inserts first, following the manager's
                     ' InsertUpdateDelete order.
