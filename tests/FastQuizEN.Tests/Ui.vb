@@ -95,4 +95,40 @@ Public Module Ui
         Return texts
     End Function
 
+    ''' <summary>Points the program's database at a new, empty folder: the next use makes a fresh file there.</summary>
+    Public Sub FreshDatabase()
+        Dim folder As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "db-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the step, answering each input box that opens with the next of the answers (Nothing, or
+    ''' none left, cancels it), and returns the boxes' prompts. Mono's InputBox is a plain Form holding
+    ''' a Label, a TextBox and OK/Cancel buttons.
+    ''' </summary>
+    Public Function Inputs(ByVal stepToRun As Action, ByVal ParamArray answers() As String) As List(Of String)
+        Dim prompts As New List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Dim watcher As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler watcher.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Any()).ToList()
+                    If Not answered.Add(box) Then Continue For
+                    prompts.Add(box.Controls.OfType(Of Label)().Single().Text)
+                    Dim answer As String = If(prompts.Count <= answers.Length, answers(prompts.Count - 1), Nothing)
+                    box.Controls.OfType(Of TextBox)().Single().Text = answer
+                    box.Controls.OfType(Of Button)().Single(Function(b) b.DialogResult = If(answer Is Nothing, DialogResult.Cancel, DialogResult.OK)).PerformClick()
+                Next
+            End Sub
+        watcher.Start()
+        Try
+            stepToRun()
+            Pump()
+        Finally
+            watcher.Dispose()
+        End Try
+        Return prompts
+    End Function
+
 End Module
