@@ -6,18 +6,18 @@ Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 ''' program opens them, saving into this run's fresh database.
 ''' </summary>
 Public Class EditingTests
+    Implements IDisposable
 
     Public Sub New()
-        Ui.Run(AddressOf Ui.Fresh)
+        Ui.Run(Sub()
+                   Ui.Fresh()
+                   Ui.FreshDatabase()
+               End Sub)
     End Sub
 
-    ''' <summary>Shows Form1 and clicks its button for the screen; returns the screen.</summary>
-    Private Shared Function Screen(Of T As Form)(ByVal button As Func(Of Form1, Button)) As T
-        My.MyProject.Forms.Form1.Show()
-        button(My.MyProject.Forms.Form1).PerformClick()
-        Ui.Pump()
-        Return Ui.Open(Of T)()
-    End Function
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(AddressOf Ui.Fresh)
+    End Sub
 
     ''' <summary>The table as a fresh Fill returns it.</summary>
     Private Shared Function Stored(ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable)) As DataRow()
@@ -45,7 +45,7 @@ Public Class EditingTests
     Public Sub StudentIsSavedAndFoundByItsThreeValues()
         Ui.Run(Sub()
                    EarlierStudent("S-earlier")
-                   Dim form As Form7 = Screen(Of Form7)(Function(main) main.Button1)
+                   Dim form As Form7 = Ui.Screen(Of Form7)(Function(main) main.Button1)
                    form.Button2.PerformClick()
                    Ui.Enter(form, "Κωδικός μαθητή", "S-7")
                    Ui.Enter(form, "Επώνυμο", "Papadopoulos")
@@ -71,7 +71,7 @@ Public Class EditingTests
     Public Sub StudentWithoutIdIsNotSaved()
         Ui.Run(Sub()
                    Dim before As Integer = Students().Length
-                   Dim form As Form7 = Screen(Of Form7)(Function(main) main.Button1)
+                   Dim form As Form7 = Ui.Screen(Of Form7)(Function(main) main.Button1)
                    form.Button2.PerformClick()
                    Ui.Enter(form, "Επώνυμο", "Nobody")
                    Assert.Equal({"Please enter ID Student!"}, Ui.Messages(Sub() form.Button3.PerformClick()))
@@ -82,7 +82,7 @@ Public Class EditingTests
     <Fact>
     Public Sub ExamRecordIsSavedWithItsKeyExportedAndGuardedOnExit()
         Ui.Run(Sub()
-                   Dim form As Form8 = Screen(Of Form8)(Function(main) main.Button2)
+                   Dim form As Form8 = Ui.Screen(Of Form8)(Function(main) main.Button2)
                    form.Button1.PerformClick()
                    Ui.Enter(form, "Κωδικός μαθητή", "S-8")
                    Assert.Equal({"Please save new entry!"}, Ui.Messages(Sub() form.Button3.PerformClick()))
@@ -112,7 +112,7 @@ Public Class EditingTests
     ''' that a fresh Fill returns it; returns the screen, still open after the save.
     ''' </summary>
     Private Shared Function SavesExercise(Of T As Form)(ByVal button As Func(Of Form1, Button), ByVal insert As Func(Of T, Button), ByVal save As Func(Of T, Button), ByVal exitButton As Func(Of T, Button), ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable), Optional ByVal fillIn As Action(Of T) = Nothing) As T
-        Dim form As T = Screen(Of T)(button)
+        Dim form As T = Ui.Screen(Of T)(button)
         Dim course As String = "Course " & GetType(T).Name
         insert(form).PerformClick()
         Ui.Enter(form, "Ενότητα", course)

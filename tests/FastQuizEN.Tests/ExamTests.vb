@@ -21,14 +21,6 @@ Public Class ExamTests
         Ui.Run(AddressOf Ui.Fresh)
     End Sub
 
-    ''' <summary>Shows Form1 and clicks the screen's button; returns the screen.</summary>
-    Private Shared Function Screen(Of T As Form)(ByVal button As Func(Of Form1, Button)) As T
-        My.MyProject.Forms.Form1.Show()
-        button(My.MyProject.Forms.Form1).PerformClick()
-        Ui.Pump()
-        Return Ui.Open(Of T)()
-    End Function
-
     ''' <summary>Puts a row (column, value, column, value...) into the database through the adapters.</summary>
     Private Shared Sub Put(ByVal table As String, ByVal ParamArray values() As Object)
         Dim data As New _MyDatabase_2DataSet()
@@ -111,7 +103,7 @@ Public Class ExamTests
                    Put("Ασκήσεις Σωστού-Λάθους", "Ενότητα", "C2", "Ομάδα", "G1", "Ερώτηση 1", "Other")
                    Put("Ασκήσεις Σωστού-Λάθους", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "The sun is a star", "Απάντηση 1", True, "Απάντηση 3", True)
                    Dim earlier As Object() = ExamTests.Earlier()
-                   Dim f As Form6 = Screen(Of Form6)(Function(m) m.Button8)
+                   Dim f As Form6 = Ui.Screen(Of Form6)(Function(m) m.Button8)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Επιλογή_ενότητας_ομάδαςToolStripButton1, "C1", "G1"))
                    Assert.Equal("The sun is a star", f.Ερώτηση_1Label2.Text)
                    f.Button1.PerformClick()
@@ -129,7 +121,7 @@ Public Class ExamTests
     Public Sub TrueFalseExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    Put("Ασκήσεις Σωστού-Λάθους", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "The sun is a star")
-                   Dim f As Form6 = Screen(Of Form6)(Function(m) m.Button8)
+                   Dim f As Form6 = Ui.Screen(Of Form6)(Function(m) m.Button8)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Επιλογή_ενότητας_ομάδαςToolStripButton1, "C1", "G9"))
                    Assert.Equal("", f.Ερώτηση_1Label2.Text)
                    f.Button1.PerformClick()
@@ -151,7 +143,7 @@ Public Class ExamTests
                    Put("Ασκήσεις αντιστοίχησης", "Ενότητα", "C1", "Ομάδα", "G1", "Πρόταση 1", "Athens",
                        "Απάντηση Α", "3", "Απάντηση Β", "1", "Απάντηση Γ", "5", "Απάντηση Δ", "2", "Απάντηση Ε", "4")
                    Dim earlier As Object() = ExamTests.Earlier()
-                   Dim f As Form10 = Screen(Of Form10)(Function(m) m.Button9)
+                   Dim f As Form10 = Ui.Screen(Of Form10)(Function(m) m.Button9)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G1"))
                    Assert.Equal("Athens", f.Πρόταση_1Label2.Text)
                    f.Button1.PerformClick()
@@ -167,7 +159,7 @@ Public Class ExamTests
     Public Sub PairingExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    Put("Ασκήσεις αντιστοίχησης", "Ενότητα", "C1", "Ομάδα", "G1", "Πρόταση 1", "Athens")
-                   Dim f As Form10 = Screen(Of Form10)(Function(m) m.Button9)
+                   Dim f As Form10 = Ui.Screen(Of Form10)(Function(m) m.Button9)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G9"))
                    Assert.Equal("", f.Πρόταση_1Label2.Text)
                    f.Button1.PerformClick()
@@ -189,7 +181,7 @@ Public Class ExamTests
                    Put("Ασκήσεις επιλογής του σωστού", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "Capital of Greece?",
                        "Έλεγχος 1α", True, "Έλεγχος 2β", True, "Έλεγχος 3γ", True, "Έλεγχος 4δ", True)
                    Dim earlier As Object() = ExamTests.Earlier()
-                   Dim f As Form12 = Screen(Of Form12)(Function(m) m.Button10)
+                   Dim f As Form12 = Ui.Screen(Of Form12)(Function(m) m.Button10)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G1"))
                    Assert.Equal("Capital of Greece?", f.Ερώτηση_1Label2.Text)
                    f.Button1.PerformClick()
@@ -207,7 +199,7 @@ Public Class ExamTests
     Public Sub MultipleChoiceExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    Put("Ασκήσεις επιλογής του σωστού", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "Capital of Greece?")
-                   Dim f As Form12 = Screen(Of Form12)(Function(m) m.Button10)
+                   Dim f As Form12 = Ui.Screen(Of Form12)(Function(m) m.Button10)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G9"))
                    Assert.Equal("", f.Ερώτηση_1Label2.Text)
                    f.Button1.PerformClick()
@@ -228,7 +220,7 @@ Public Class ExamTests
                    Put("Ασκήσεις συμπλήρωσης κενού", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "The ... is a star",
                        "Απάντηση 1", "sun", "Απάντηση 2", "moon", "Απάντηση 3", "earth", "Απάντηση 4", "mars", "Απάντηση 5", "venus")
                    Dim earlier As Object() = ExamTests.Earlier()
-                   Dim f As Form14 = Screen(Of Form14)(Function(m) m.Button11)
+                   Dim f As Form14 = Ui.Screen(Of Form14)(Function(m) m.Button11)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G1"))
                    Assert.Equal("The ... is a star", f.Ερώτηση_1Label2.Text)
                    f.Button7.PerformClick()
@@ -243,7 +235,7 @@ Public Class ExamTests
     Public Sub WordCompletionExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    Put("Ασκήσεις συμπλήρωσης κενού", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "The ... is a star")
-                   Dim f As Form14 = Screen(Of Form14)(Function(m) m.Button11)
+                   Dim f As Form14 = Ui.Screen(Of Form14)(Function(m) m.Button11)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G9"))
                    Assert.Equal("", f.Ερώτηση_1Label2.Text)
                    f.Button7.PerformClick()
@@ -262,7 +254,7 @@ Public Class ExamTests
                    Put("Ασκήσεις Φωτοκουίζ 1", "Ενότητα", "C1", "Ομάδα", "G1", "Όνομα1", "Lion", "Όνομα2", "Eagle", "Όνομα3", "Shark", "Όνομα4", "Frog",
                        "Απάντηση1", "Eagle", "Απάντηση2", "Lion", "Απάντηση3", "Frog", "Απάντηση4", "Shark", "Απάντηση5", "Snake")
                    Dim earlier As Object() = ExamTests.Earlier()
-                   Dim f As Form16 = Screen(Of Form16)(Function(m) m.Button12)
+                   Dim f As Form16 = Ui.Screen(Of Form16)(Function(m) m.Button12)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G1"))
                    Assert.Equal("Eagle", f.Απάντηση1Label1.Text)
                    f.Button5.PerformClick()
@@ -281,7 +273,7 @@ Public Class ExamTests
     Public Sub PhotoQuiz1ExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    Put("Ασκήσεις Φωτοκουίζ 1", "Ενότητα", "C1", "Ομάδα", "G1", "Απάντηση1", "Eagle", "Απάντηση2", "Lion", "Απάντηση3", "Frog", "Απάντηση4", "Shark")
-                   Dim f As Form16 = Screen(Of Form16)(Function(m) m.Button12)
+                   Dim f As Form16 = Ui.Screen(Of Form16)(Function(m) m.Button12)
                    Assert.Empty(Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G9"))
                    Assert.Equal("", f.Απάντηση1Label1.Text)
                    Pick(f.ΕνότηταToolStripTextBox, f.ΟμάδαToolStripTextBox, f.Επιλογή_ενότητας_ομάδαςToolStripButton, "C1", "G1")
@@ -313,7 +305,7 @@ Public Class ExamTests
                    PutPhotoQuiz2("C2", 500, 50)
                    PutPhotoQuiz2("C1", 100, 10)
                    Dim earlier As Object() = ExamTests.Earlier()
-                   Dim f As Form18 = Screen(Of Form18)(Function(m) m.Button13)
+                   Dim f As Form18 = Ui.Screen(Of Form18)(Function(m) m.Button13)
                    Dim blanks() As Label = {f.Κενό1Label1, f.Κενό2Label1, f.Κενό3Label1, f.Κενό4Label1, f.Κενό5Label1}
                    ' At load, the first exercise's places; then the chosen one's.
                    Assert.Equal({501, 502, 503, 504, 505}, blanks.Select(Function(b) b.Left))
@@ -340,7 +332,7 @@ Public Class ExamTests
     Public Sub PhotoQuiz2ExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    PutPhotoQuiz2("C1", 100, 10)
-                   Dim f As Form18 = Screen(Of Form18)(Function(m) m.Button13)
+                   Dim f As Form18 = Ui.Screen(Of Form18)(Function(m) m.Button13)
                    Assert.Equal({"The Course or Chapter does not exist."}, Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Select1ToolStripButton, "C1", "G9"))
                    Assert.Equal("", f.Απάντηση1Label1.Text)
                    Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Select1ToolStripButton, "C1", "G1")

@@ -25,8 +25,6 @@ Public Module Ui
                                               item()
                                           Next
                                       End Sub)
-                ' The program's database file goes into this run's fresh HOME.
-                AppDomain.CurrentDomain.SetData("DataDirectory", Environment.GetEnvironmentVariable("HOME"))
                 uiThread.IsBackground = True
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.Start()
@@ -81,6 +79,14 @@ Public Module Ui
             If inner IsNot Nothing Then Return inner
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>Shows Form1 and clicks its button for the screen, as the user does; returns the screen.</summary>
+    Public Function Screen(Of T As Form)(ByVal button As Func(Of Form1, Button)) As T
+        My.MyProject.Forms.Form1.Show()
+        button(My.MyProject.Forms.Form1).PerformClick()
+        Pump()
+        Return Open(Of T)()
     End Function
 
     ''' <summary>The open form of the given type, or Nothing.</summary>
