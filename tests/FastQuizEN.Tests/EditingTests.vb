@@ -6,18 +6,7 @@ Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 ''' program opens them, saving into this run's fresh database.
 ''' </summary>
 Public Class EditingTests
-    Implements IDisposable
-
-    Public Sub New()
-        Ui.Run(Sub()
-                   Ui.Fresh()
-                   Ui.FreshDatabase()
-               End Sub)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(AddressOf Ui.Fresh)
-    End Sub
+    Inherits ScreenTests
 
     ''' <summary>The table as a fresh Fill returns it.</summary>
     Private Shared Function Stored(ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable)) As DataRow()
@@ -195,14 +184,15 @@ Public Class EditingTests
         Using picture As New Bitmap(3, 2)
             picture.Save(file, Imaging.ImageFormat.Png)
         End Using
+        Dim loaded As Boolean = False
+        AddHandler box.LoadCompleted, Sub() loaded = True
         dialog.FileName = file
         GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, {New ComponentModel.CancelEventArgs()})
         Dim deadline As Date = Date.Now.AddSeconds(10)
-        Do While box.Image Is Nothing AndAlso Date.Now < deadline
+        Do Until loaded OrElse Date.Now > deadline
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
-        Ui.Pump()
     End Sub
 
     <Fact>

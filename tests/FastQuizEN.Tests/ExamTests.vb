@@ -7,19 +7,7 @@ Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 ''' them, on a fresh database holding the exercises (and an earlier exam) each test puts in.
 ''' </summary>
 Public Class ExamTests
-    Implements IDisposable
-
-    Public Sub New()
-        Ui.Run(Sub()
-                   Ui.Fresh()
-                   Ui.FreshDatabase()
-               End Sub)
-    End Sub
-
-    ''' <summary>Closes the screens: one left open for Mono to finalize at exit crashes the run.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(AddressOf Ui.Fresh)
-    End Sub
+    Inherits ScreenTests
 
     ''' <summary>Puts a row (column, value, column, value...) into the database through the adapters.</summary>
     Private Shared Sub Put(ByVal table As String, ByVal ParamArray values() As Object)

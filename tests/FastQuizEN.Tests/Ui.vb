@@ -99,17 +99,43 @@ Public Module Ui
     ''' and returns the boxes' texts in order.
     ''' </summary>
     Public Function Messages(ByVal stepToRun As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
-        Dim texts As New List(Of String)
+        Return Answering(stepToRun, Function(f) f.GetType().Name = "MessageBoxForm",
+            Function(box, count)
+                Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
+                If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                ' Mono's MessageBoxForm paints its text from this field.
+                Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+            End Function)
+    End Function
+
+    ''' <summary>
+    ''' Runs the step, answering each input box that opens with the next of the answers (Nothing, or
+    ''' none left, cancels it), and returns the boxes' prompts. Mono's InputBox is a plain Form holding
+    ''' a Label, a TextBox and OK/Cancel buttons.
+    ''' </summary>
+    Public Function Inputs(ByVal stepToRun As Action, ByVal ParamArray answers() As String) As List(Of String)
+        Return Answering(stepToRun, Function(f) f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Any(),
+            Function(box, count)
+                Dim answer As String = If(count < answers.Length, answers(count), Nothing)
+                Dim prompt As String = box.Controls.OfType(Of Label)().Single().Text
+                box.Controls.OfType(Of TextBox)().Single().Text = answer
+                box.Controls.OfType(Of Button)().Single(Function(b) b.DialogResult = If(answer Is Nothing, DialogResult.Cancel, DialogResult.OK)).PerformClick()
+                Return prompt
+            End Function)
+    End Function
+
+    ''' <summary>
+    ''' Runs the step while a timer answers each dialog that opens (its modal loop keeps the timer
+    ''' ticking); returns what the answers recorded, in order.
+    ''' </summary>
+    Private Function Answering(ByVal stepToRun As Action, ByVal isDialog As Func(Of Form, Boolean), ByVal answerIt As Func(Of Form, Integer, String)) As List(Of String)
+        Dim recorded As New List(Of String)
         Dim answered As New HashSet(Of Form)
         Dim watcher As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler watcher.Tick,
             Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    If Not answered.Add(box) Then Continue For
-                    ' Mono's MessageBoxForm paints its text from this field.
-                    texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                    Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
-                    If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(isDialog).ToList()
+                    If answered.Add(box) Then recorded.Add(answerIt(box, recorded.Count))
                 Next
             End Sub
         watcher.Start()
@@ -119,7 +145,7 @@ Public Module Ui
         Finally
             watcher.Dispose()
         End Try
-        Return texts
+        Return recorded
     End Function
 
     ''' <summary>Points the program's database at a new, empty folder: the next use makes a fresh file there.</summary>
@@ -129,33 +155,25 @@ Public Module Ui
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
     End Sub
 
-    ''' <summary>
-    ''' Runs the step, answering each input box that opens with the next of the answers (Nothing, or
-    ''' none left, cancels it), and returns the boxes' prompts. Mono's InputBox is a plain Form holding
-    ''' a Label, a TextBox and OK/Cancel buttons.
-    ''' </summary>
-    Public Function Inputs(ByVal stepToRun As Action, ByVal ParamArray answers() As String) As List(Of String)
-        Dim prompts As New List(Of String)
-        Dim answered As New HashSet(Of Form)
-        Dim watcher As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler watcher.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Any()).ToList()
-                    If Not answered.Add(box) Then Continue For
-                    prompts.Add(box.Controls.OfType(Of Label)().Single().Text)
-                    Dim answer As String = If(prompts.Count <= answers.Length, answers(prompts.Count - 1), Nothing)
-                    box.Controls.OfType(Of TextBox)().Single().Text = answer
-                    box.Controls.OfType(Of Button)().Single(Function(b) b.DialogResult = If(answer Is Nothing, DialogResult.Cancel, DialogResult.OK)).PerformClick()
-                Next
-            End Sub
-        watcher.Start()
-        Try
-            stepToRun()
-            Pump()
-        Finally
-            watcher.Dispose()
-        End Try
-        Return prompts
-    End Function
-
 End Module
+
+''' <summary>
+''' Tests of the database screens: each starts with no form open, default settings and an empty
+''' database, and closes its screens at the end (Mono, finalizing a screen left open at exit, can
+''' crash the run).
+''' </summary>
+Public MustInherit Class ScreenTests
+    Implements IDisposable
+
+    Protected Sub New()
+        Ui.Run(Sub()
+                   Ui.Fresh()
+                   Ui.FreshDatabase()
+               End Sub)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(AddressOf Ui.Fresh)
+    End Sub
+
+End Class
