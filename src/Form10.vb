@@ -193,7 +193,7 @@ Public Class Form10
             ' go blank. If the query fails, the message is shown and the resetting below still
             ' runs.
             Me.Ασκήσεις_αντιστοίχησηςTableAdapter.Επιλογή_ενότητας_ομάδας(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης, ΕνότηταToolStripTextBox.Text, ΟμάδαToolStripTextBox.Text)
-            If Me.Ασκήσεις_αντιστοίχησηςBindingSource.Count = 0 Then For Each b As Binding In Me.Ασκήσεις_αντιστοίχησηςBindingSource.CurrencyManager.Bindings : CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing}) : Next ' Under Mono, an emptied list leaves its bound controls showing the old row.
+            ClearWhenEmpty(Me.Ασκήσεις_αντιστοίχησηςBindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try

@@ -97,7 +97,7 @@ Partial Public Class Form12
             ' fails, only the message is shown, and the reset below still runs on whatever rows
             ' the table holds.
             Me.Ασκήσεις_επιλογής_του_σωστούTableAdapter.Επιλογή_ενότητας_ομάδας(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού, ΕνότηταToolStripTextBox.Text, ΟμάδαToolStripTextBox.Text)
-            If Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.Count = 0 Then For Each b As Binding In Me.Ασκήσεις_επιλογής_του_σωστούBindingSource.CurrencyManager.Bindings : CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing}) : Next ' Under Mono, an emptied list leaves its bound controls showing the old row.
+            ClearWhenEmpty(Me.Ασκήσεις_επιλογής_του_σωστούBindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try

@@ -173,7 +173,7 @@ Public Class Form14
             ' Refills the exercise table through a query that takes the typed course and chapter.
             ' Any exception is shown, and the answers are hidden either way.
             Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Επιλογή_ενότητας_ομάδας(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού, ΕνότηταToolStripTextBox.Text, ΟμάδαToolStripTextBox.Text)
-            If Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.Count = 0 Then For Each b As Binding In Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.CurrencyManager.Bindings : CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing}) : Next ' Under Mono, an emptied list leaves its bound controls showing the old row.
+            ClearWhenEmpty(Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try

@@ -55,7 +55,7 @@ Public Class Form16
     Private Sub Επιλογή_ενότητας_ομάδαςToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Επιλογή_ενότητας_ομάδαςToolStripButton.Click
         Try
             Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Επιλογή_ενότητας_ομάδας(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1, ΕνότηταToolStripTextBox.Text, ΟμάδαToolStripTextBox.Text)
-            If Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.Count = 0 Then For Each b As Binding In Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.CurrencyManager.Bindings : CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing}) : Next ' Under Mono, an emptied list leaves its bound controls showing the old row.
+            ClearWhenEmpty(Me.Ασκήσεις_Φωτοκουίζ_1BindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try

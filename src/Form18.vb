@@ -81,7 +81,7 @@ Public Class Form18
 
         Try
             Me.Φωτοκουίζ_2TableAdapter.Select1(Me._MyDatabase_2DataSet.Φωτοκουίζ_2, ΕνότηταToolStripTextBox1.Text, ΟμάδαToolStripTextBox1.Text)
-            If Me.Φωτοκουίζ_2BindingSource.Count = 0 Then For Each b As Binding In Me.Φωτοκουίζ_2BindingSource.CurrencyManager.Bindings : CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing}) : Next ' Under Mono, an emptied list leaves its bound controls showing the old row.
+            ClearWhenEmpty(Me.Φωτοκουίζ_2BindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
             ' An empty PosX1 after the query means it returned no row.
             If String.IsNullOrEmpty(PosX1Label1.Text) Then
                 MsgBox("The Course or Chapter does not exist.")

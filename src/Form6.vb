@@ -48,7 +48,7 @@ Public Class Form6
             ' chapter. If the query throws, the message is shown, and the reset below still runs,
             ' so the old answers never stay visible.
             Me.Ασκήσεις_Σωστού_ΛάθουςTableAdapter.Επιλογή_ενότητας_ομάδας(Me._MyDatabase_2DataSet._Ασκήσεις_Σωστού_Λάθους, Me.ΕνότηταToolStripTextBox1.Text, Me.ΟμάδαToolStripTextBox1.Text)
-            If Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.Count = 0 Then For Each b As Binding In Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource.CurrencyManager.Bindings : CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing}) : Next ' Under Mono, an emptied list leaves its bound controls showing the old row.
+            ClearWhenEmpty(Me.Ασκήσεις_Σωστού_ΛάθουςBindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
         Catch er As System.Exception
             System.Windows.Forms.MessageBox.Show(er.Message)
         End Try
