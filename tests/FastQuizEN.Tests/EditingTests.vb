@@ -8,13 +8,6 @@ Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 Public Class EditingTests
     Inherits ScreenTests
 
-    ''' <summary>The table as a fresh Fill returns it.</summary>
-    Private Shared Function Stored(ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable)) As DataRow()
-        Dim data As New _MyDatabase_2DataSet()
-        Dim table As DataTable = fill(data)
-        Return table.Rows.Cast(Of DataRow)().ToArray()
-    End Function
-
     Private Shared Function Students() As DataRow()
         Return Stored(Function(d)
                           Call New Εισαγωγή_ΜαθητώνTableAdapter().Fill(d.Εισαγωγή_Μαθητών)
@@ -22,18 +15,10 @@ Public Class EditingTests
                       End Function)
     End Function
 
-    ''' <summary>Puts a student in the database through the adapters, as an earlier save would.</summary>
-    Private Shared Sub EarlierStudent(ByVal id As String)
-        Dim data As New _MyDatabase_2DataSet()
-        data.Εισαγωγή_Μαθητών.Rows.Add(id, "Earlier", "Student", Nothing, "A1")
-        Dim manager As New TableAdapterManager With {.Εισαγωγή_ΜαθητώνTableAdapter = New Εισαγωγή_ΜαθητώνTableAdapter()}
-        manager.UpdateAll(data)
-    End Sub
-
     <Fact>
     Public Sub StudentIsSavedAndFoundByItsThreeValues()
         Ui.Run(Sub()
-                   EarlierStudent("S-earlier")
+                   Put("Εισαγωγή Μαθητών", "Κωδικός μαθητή", "S-earlier", "Επώνυμο", "Earlier", "Τάξη", "A1")
                    Dim form As Form7 = Ui.Screen(Of Form7)(Function(main) main.Button1)
                    form.Button2.PerformClick()
                    Ui.Enter(form, "Κωδικός μαθητή", "S-7")

@@ -9,28 +9,12 @@ Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 Public Class ExamTests
     Inherits ScreenTests
 
-    ''' <summary>Puts a row (column, value, column, value...) into the database through the adapters.</summary>
-    Private Shared Sub Put(ByVal table As String, ByVal ParamArray values() As Object)
-        Dim data As New _MyDatabase_2DataSet()
-        Dim row As DataRow = data.Tables(table).NewRow()
-        For i As Integer = 0 To values.Length - 1 Step 2
-            row(CStr(values(i))) = values(i + 1)
-        Next
-        data.Tables(table).Rows.Add(row)
-        Call New TableAdapterManager With {.Εισαγωγή_εξέτασηςTableAdapter = New Εισαγωγή_εξέτασηςTableAdapter(),
-            .Ασκήσεις_Σωστού_ΛάθουςTableAdapter = New Ασκήσεις_Σωστού_ΛάθουςTableAdapter(),
-            .Ασκήσεις_αντιστοίχησηςTableAdapter = New Ασκήσεις_αντιστοίχησηςTableAdapter(),
-            .Ασκήσεις_επιλογής_του_σωστούTableAdapter = New Ασκήσεις_επιλογής_του_σωστούTableAdapter(),
-            .Ασκήσεις_συμπλήρωσης_κενούTableAdapter = New Ασκήσεις_συμπλήρωσης_κενούTableAdapter(),
-            .Ασκήσεις_Φωτοκουίζ_1TableAdapter = New Ασκήσεις_Φωτοκουίζ_1TableAdapter(),
-            .Φωτοκουίζ_2TableAdapter = New Φωτοκουίζ_2TableAdapter()}.UpdateAll(data)
-    End Sub
-
     ''' <summary>The exam rows as a fresh Fill returns them.</summary>
     Private Shared Function Exams() As DataRow()
-        Dim data As New _MyDatabase_2DataSet()
-        Call New Εισαγωγή_εξέτασηςTableAdapter().Fill(data.Εισαγωγή_εξέτασης)
-        Return data.Εισαγωγή_εξέτασης.Rows.Cast(Of DataRow)().ToArray()
+        Return Stored(Function(d)
+                          Call New Εισαγωγή_εξέτασηςTableAdapter().Fill(d.Εισαγωγή_εξέτασης)
+                          Return d.Εισαγωγή_εξέτασης
+                      End Function)
     End Function
 
     ''' <summary>Puts in an exam saved earlier, with every score; returns it as stored.</summary>

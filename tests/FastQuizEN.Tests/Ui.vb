@@ -3,6 +3,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
+Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 
 ' Mono's WinForms wants every form on one thread, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -175,5 +176,30 @@ Public MustInherit Class ScreenTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(AddressOf Ui.Fresh)
     End Sub
+
+    ''' <summary>Puts a row (column, value, column, value...) into the database through the adapters.</summary>
+    Protected Shared Sub Put(ByVal table As String, ByVal ParamArray values() As Object)
+        Dim data As New _MyDatabase_2DataSet()
+        Dim row As DataRow = data.Tables(table).NewRow()
+        For i As Integer = 0 To values.Length - 1 Step 2
+            row(CStr(values(i))) = values(i + 1)
+        Next
+        data.Tables(table).Rows.Add(row)
+        Call New TableAdapterManager With {.Εισαγωγή_ΜαθητώνTableAdapter = New Εισαγωγή_ΜαθητώνTableAdapter(),
+            .Εισαγωγή_εξέτασηςTableAdapter = New Εισαγωγή_εξέτασηςTableAdapter(),
+            .Ασκήσεις_Σωστού_ΛάθουςTableAdapter = New Ασκήσεις_Σωστού_ΛάθουςTableAdapter(),
+            .Ασκήσεις_αντιστοίχησηςTableAdapter = New Ασκήσεις_αντιστοίχησηςTableAdapter(),
+            .Ασκήσεις_επιλογής_του_σωστούTableAdapter = New Ασκήσεις_επιλογής_του_σωστούTableAdapter(),
+            .Ασκήσεις_συμπλήρωσης_κενούTableAdapter = New Ασκήσεις_συμπλήρωσης_κενούTableAdapter(),
+            .Ασκήσεις_Φωτοκουίζ_1TableAdapter = New Ασκήσεις_Φωτοκουίζ_1TableAdapter(),
+            .Φωτοκουίζ_2TableAdapter = New Φωτοκουίζ_2TableAdapter()}.UpdateAll(data)
+    End Sub
+
+    ''' <summary>The table as a fresh Fill returns it.</summary>
+    Protected Shared Function Stored(ByVal fill As Func(Of _MyDatabase_2DataSet, DataTable)) As DataRow()
+        Dim data As New _MyDatabase_2DataSet()
+        Dim table As DataTable = fill(data)
+        Return table.Rows.Cast(Of DataRow)().ToArray()
+    End Function
 
 End Class
