@@ -3,10 +3,10 @@
 ' trial and activation checks stay in force.
 Public Class SecurityManager
 
-    ''' <summary>The physical address of this machine's first network adapter, as a number.</summary>
+    ''' <summary>The physical address of this machine's first network adapter that has one, as a number.</summary>
     Public Function GetSerial() As Long
         Dim serial As Long = 0
-        For Each part As Byte In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()(0).GetPhysicalAddress().GetAddressBytes()
+        For Each part As Byte In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().Select(Function(n) n.GetPhysicalAddress().GetAddressBytes()).First(Function(bytes) bytes.Length > 0)
             serial = serial * 256 + part
         Next
         Return serial

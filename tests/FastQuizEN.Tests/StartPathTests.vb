@@ -1,3 +1,5 @@
+Imports System.Threading
+
 ''' <summary>
 ''' Issue 2's jobs: the trial gate, Trial, Activate, InsertForm's Enter and Clear, and Form1, driven
 ''' through the forms' default instances as the program joins them.
@@ -67,27 +69,81 @@ Public Class StartPathTests
     End Sub
 
     <Fact>
-    Public Sub EnterSavesTheDetailsAndForm1ShowsThem()
-        Ui.Run(Sub()
-                   My.MyProject.Forms.InsertForm.Show()
-                   Ui.Pump()
-                   Dim details As InsertForm = Ui.Open(Of InsertForm)()
-                   details.TextBox1.Text = "1st Lyceum"
-                   details.TextBox2.Text = "B2"
-                   details.TextBox3.Text = "Physics"
-                   details.TextBox4.Text = "K. Papas"
-                   details.Button2.PerformClick()
-                   Ui.Pump()
-                   Dim expected As String() = {"1st Lyceum", "B2", "Physics", "K. Papas"}
-                   Dim main As Form1 = Ui.Open(Of Form1)()
-                   Assert.Equal(expected, {main.Label5.Text, main.Label6.Text, main.Label7.Text, main.Label8.Text})
-                   Assert.True(details.IsDisposed)
-                   ' What the next start reads back from the saved file.
-                   My.Settings.Reload()
-                   Assert.Equal(expected, {My.Settings.School, My.Settings.Classroom, My.Settings.Lesson, My.Settings.Professor})
-                   Assert.True(My.Settings.Start)
-               End Sub)
+    Public Sub EnterIsSavedForTheNextStart()
+        Dim first As String() = CType(RunProgram(AddressOf FirstRun), String())
+        Dim nextStart As String() = CType(RunProgram(AddressOf NextRun), String())
+        Assert.Equal({first(0), "1st Lyceum", "B2", "Physics", "K. Papas"}, nextStart)
     End Sub
+
+    ''' <summary>
+    ''' Starts the built program from its own entry point in a new AppDomain with its own
+    ''' FastQuizEN.exe.config, as `mono FastQuizEN.exe` does (under the test runner neither is in
+    ''' use); runs the step in that domain and waits for the program to end. Returns the step's result.
+    ''' </summary>
+    Private Shared Function RunProgram(ByVal stepToRun As CrossAppDomainDelegate) As Object
+        Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FastQuizEN.exe")
+        Dim domain As AppDomain = AppDomain.CreateDomain("FastQuizEN", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = exe & ".config"})
+        Dim program As New Thread(Sub()
+                                      Try
+                                          domain.ExecuteAssembly(exe)
+                                      Catch ex As AppDomainUnloadedException
+                                          ' A failed step ends the domain with the program still running.
+                                      End Try
+                                  End Sub)
+        program.SetApartmentState(ApartmentState.STA)
+        program.Start()
+        Try
+            domain.DoCallBack(stepToRun)
+            Assert.True(program.Join(TimeSpan.FromSeconds(30)), "the program did not end")
+            Return domain.GetData("result")
+        Finally
+            AppDomain.Unload(domain)
+        End Try
+    End Function
+
+    ''' <summary>Run Trial, Enter with the four details, then close the main window.</summary>
+    Private Shared Sub FirstRun()
+        Dim trialEnd As String = OnForm(Of ActivationForm)(Function(f)
+                                                               f.btnTrial.PerformClick()
+                                                               Return f.explbl.Text
+                                                           End Function)
+        OnForm(Of InsertForm)(Function(f)
+                                  f.TextBox1.Text = "1st Lyceum"
+                                  f.TextBox2.Text = "B2"
+                                  f.TextBox3.Text = "Physics"
+                                  f.TextBox4.Text = "K. Papas"
+                                  f.Button2.PerformClick()
+                                  Return Nothing
+                              End Function)
+        OnForm(Of Form1)(Function(f)
+                             f.Close()
+                             Return Nothing
+                         End Function)
+        AppDomain.CurrentDomain.SetData("result", {trialEnd})
+    End Sub
+
+    ''' <summary>The next start: the trial's end date, then Run Trial and what the main window shows.</summary>
+    Private Shared Sub NextRun()
+        Dim trialEnd As String = OnForm(Of ActivationForm)(Function(f)
+                                                               f.btnTrial.PerformClick()
+                                                               Return f.explbl.Text
+                                                           End Function)
+        AppDomain.CurrentDomain.SetData("result", OnForm(Of Form1)(Function(f)
+                                                                       Dim shown As String() = {trialEnd, f.Label5.Text, f.Label6.Text, f.Label7.Text, f.Label8.Text}
+                                                                       f.Close()
+                                                                       Return shown
+                                                                   End Function))
+    End Sub
+
+    ''' <summary>Waits for the running program to show a form of the type, then acts on it on the program's UI thread.</summary>
+    Private Shared Function OnForm(Of T As Form)(ByVal act As Func(Of T, Object)) As Object
+        For i As Integer = 1 To 300
+            Dim shown As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso Not f.IsDisposed)
+            If shown IsNot Nothing Then Return shown.Invoke(act, shown)
+            Thread.Sleep(100)
+        Next
+        Throw New TimeoutException(GetType(T).Name & " never showed")
+    End Function
 
     <Fact>
     Public Sub ClearEmptiesTheFields()
