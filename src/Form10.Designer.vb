@@ -642,6 +642,7 @@ Partial Class Form10
         Me.ΟμάδαToolStripTextBox.ForeColor = System.Drawing.Color.Maroon
         Me.ΟμάδαToolStripTextBox.Name = "ΟμάδαToolStripTextBox"
         Me.ΟμάδαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.ΕνότηταToolStripTextBox, Me.ΟμάδαToolStripTextBox)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton
         '

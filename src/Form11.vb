@@ -47,6 +47,7 @@ Public Class Form11
     Private Sub Ασκήσεις_αντιστοίχησηςBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_αντιστοίχησηςBindingNavigatorSaveItem.Click
 
         Me.Validate()
+        WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
         Ασκήσεις_αντιστοίχησηςBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)
@@ -102,7 +103,11 @@ Public Class Form11
         Dim answer As MsgBoxResult
         answer = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx." & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
         If answer = MsgBoxResult.Yes Then
-            Process.Start("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
+            Try
+                Process.Start("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
+            Catch er As System.ComponentModel.Win32Exception ' Under Mono, no program opens a document.
+                System.Windows.Forms.MessageBox.Show(er.Message)
+            End Try
         End If
 
 

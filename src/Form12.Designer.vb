@@ -1107,6 +1107,7 @@ Partial Class Form12
         '
         Me.ΟμάδαToolStripTextBox.Name = "ΟμάδαToolStripTextBox"
         Me.ΟμάδαToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.ΕνότηταToolStripTextBox, Me.ΟμάδαToolStripTextBox)
         '
         'Επιλογή_ενότητας_ομάδαςToolStripButton
         '

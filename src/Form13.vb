@@ -70,6 +70,7 @@ Public Class Form13
     Private Sub Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem.Click
         'Καθαροισμός όλων των προσωρινών αλλαγών που εκκρεμούν
         Me.Validate()
+        WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
 
         Ασκήσεις_επιλογής_του_σωστούBindingSource.EndEdit()
 
@@ -139,7 +140,11 @@ Public Class Form13
 
         If result = MsgBoxResult.Yes Then
             ' User chose Yes.
-            Process.Start("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
+            Try
+                Process.Start("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
+            Catch er As System.ComponentModel.Win32Exception ' Under Mono, no program opens a document.
+                System.Windows.Forms.MessageBox.Show(er.Message)
+            End Try
         End If
 
 

@@ -41,6 +41,7 @@ Public Class Form15
     End Sub
     Private Sub Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem.Click
         Me.Validate()
+        WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
         Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού)
@@ -79,7 +80,11 @@ Public Class Form15
         Dim response As Microsoft.VisualBasic.MsgBoxResult
         response = MsgBox("Export Complete!" & System.Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx" & System.Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
         If response = vbYes Then
-            System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
+            Try
+                System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
+            Catch er As System.ComponentModel.Win32Exception ' Under Mono, no program opens a document.
+                System.Windows.Forms.MessageBox.Show(er.Message)
+            End Try
         End If
     End Sub
     ''' <summary>

@@ -9,6 +9,7 @@
 ''' </summary>
 Public Class Form16
     Private Sub Form16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ClearPictureWhenEmpty(Φωτο1PictureBox, Φωτο2PictureBox, Φωτο3PictureBox, Φωτο4PictureBox) ' Under Mono, an empty picture value leaves the old picture showing.
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
         Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
         Όνομα1Label1.Visible = False

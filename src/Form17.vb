@@ -4,6 +4,7 @@
 ''' </summary>
 Public Class Form17
     Private Sub Form17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ClearPictureWhenEmpty(Φωτο1PictureBox, Φωτο2PictureBox, Φωτο3PictureBox, Φωτο4PictureBox) ' Under Mono, an empty picture value leaves the old picture showing.
         ' ClearBeforeFill is set, so this load replaces any rows already in the table.
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
         Button6.Enabled = True
@@ -43,6 +44,7 @@ Public Class Form17
     ''' </summary>
     Private Sub Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.Click
         Me.Validate()
+        WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)

@@ -1223,6 +1223,7 @@ Partial Class Form18
         Me.ΟμάδαToolStripTextBox1.ForeColor = System.Drawing.Color.Maroon
         Me.ΟμάδαToolStripTextBox1.Name = "ΟμάδαToolStripTextBox1"
         Me.ΟμάδαToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        KeepDesignedWidth(Me.ΕνότηταToolStripTextBox1, Me.ΟμάδαToolStripTextBox1)
         '
         'Select1ToolStripButton
         '

@@ -25,6 +25,7 @@ Public Class Form18
     Dim sumftqz As Integer
 
     Private Sub Form18_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ClearPictureWhenEmpty(ΕικόναPictureBox) ' Under Mono, an empty picture value leaves the old picture showing.
 
         ' Both tables are filled before the bound labels are read below, because the blank
         ' positions come from the current quiz row.

@@ -30,6 +30,7 @@ Public Class Form19
     ''' </summary>
     Private isDragging As Boolean = False '/////// Μεταβλητή - Reading position
     Private Sub Form19_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ClearPictureWhenEmpty(ΕικόναPictureBox) ' Under Mono, an empty picture value leaves the old picture showing.
         ' ClearBeforeFill is set in the designer, so Fill empties the table before loading and the
         ' form starts from the stored rows only.
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
@@ -266,6 +267,7 @@ Public Class Form19
     ''' </summary>
     Private Sub Φωτοκουίζ_2BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Φωτοκουίζ_2BindingNavigatorSaveItem.Click
         Me.Validate()
+        WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
         Me.Φωτοκουίζ_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)

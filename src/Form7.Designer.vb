@@ -980,6 +980,7 @@ Partial Class Form7
         Me.ΤάξηToolStripTextBox.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.ΤάξηToolStripTextBox.Name = "ΤάξηToolStripTextBox"
         Me.ΤάξηToolStripTextBox.Size = New System.Drawing.Size(50, 25)
+        KeepDesignedWidth(Me.ΕπώνυμοToolStripTextBox, Me.ΌνομαToolStripTextBox, Me.ΤάξηToolStripTextBox)
         '
         'FillByStudentToolStripButton
         '

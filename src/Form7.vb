@@ -6,6 +6,7 @@
 Public Class Form7
 
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ClearPictureWhenEmpty(PhotoPictureBox) ' Under Mono, an empty picture value leaves the old picture showing.
         ' Loads every student row. Because ClearBeforeFill is set, any earlier filtered result is
         ' replaced.
         Me.Εισαγωγή_ΜαθητώνTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών)
@@ -25,6 +26,7 @@ Public Class Form7
             ' in a message box. Each save handler later calls Fill again, which drops this
             ' filtered view.
             Me.Εισαγωγή_ΜαθητώνTableAdapter.FillByStudent(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών, ΕπώνυμοToolStripTextBox.Text, ΌνομαToolStripTextBox.Text, ΤάξηToolStripTextBox.Text)
+            ClearWhenEmpty(Me.Εισαγωγή_ΜαθητώνBindingSource) ' Under Mono, an emptied list leaves its bound controls showing the old row.
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
@@ -103,6 +105,7 @@ Public Class Form7
 
     Private Sub Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Εισαγωγή_ΜαθητώνBindingNavigatorSaveItem.Click
         Me.Validate()
+        WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
         Me.Εισαγωγή_ΜαθητώνBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Εισαγωγή_ΜαθητώνTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_Μαθητών)
@@ -170,7 +173,11 @@ Public Class Form7
                                             MsgBoxStyle.YesNo)
         If result = MsgBoxResult.Yes Then
             ' Opens the file with whatever program Windows associates with .xlsx.
-            System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
+            Try
+                System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
+            Catch er As System.ComponentModel.Win32Exception ' Under Mono, no program opens a document.
+                System.Windows.Forms.MessageBox.Show(er.Message)
+            End Try
         End If
 
     End Sub

@@ -51,6 +51,7 @@ Public Class Form8
             MsgBox("Please enter ID Student!")
         Else
             Me.Validate()
+            WriteFocused(Me) ' Under Mono, Validate leaves the focused box unwritten.
             Me.Εισαγωγή_εξέτασηςBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
             Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
@@ -86,7 +87,11 @@ Public Class Form8
         releaseObject(Worksheeta)
         Dim result As MsgBoxResult = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx" & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
         If result = MsgBoxResult.Yes Then
-            System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
+            Try
+                System.Diagnostics.Process.Start("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
+            Catch er As System.ComponentModel.Win32Exception ' Under Mono, no program opens a document.
+                System.Windows.Forms.MessageBox.Show(er.Message)
+            End Try
         End If
     End Sub
     Private Sub releaseObject(ByVal obj As Object)

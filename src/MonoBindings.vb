@@ -1,6 +1,6 @@
 ''' <summary>
-''' Binding work that Mono's Windows Forms leaves undone and the exam screens rely on, done as .NET
-''' does it.
+''' Binding work that Mono's Windows Forms leaves undone and the screens rely on, done as .NET does
+''' it.
 ''' </summary>
 Friend Module MonoBindings
 
@@ -14,6 +14,38 @@ Friend Module MonoBindings
                 CallByName(b.Control, b.PropertyName, CallType.Set, {Nothing})
             Next
         End If
+    End Sub
+
+    ''' <summary>
+    ''' On .NET, Validate writes the focused control's bound values into the row before a save; Mono
+    ''' doesn't implement it, and a toolbar click leaves the focus in the box, so they are written here.
+    ''' </summary>
+    Friend Sub WriteFocused(ByVal form As ContainerControl)
+        If form.ActiveControl IsNot Nothing Then
+            For Each b As Binding In form.ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono sizes a ToolStripTextBox from its text and ignores the designed Size (an empty box is 0 px
+    ''' wide); the hosted TextBox's MinimumSize keeps the designed width. Called before the layout.
+    ''' </summary>
+    Friend Sub KeepDesignedWidth(ByVal ParamArray boxes() As ToolStripTextBox)
+        For Each box As ToolStripTextBox In boxes
+            box.TextBox.MinimumSize = New Size(box.Width, 0)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' .NET shows no picture when a bound picture value is empty; Mono can't convert the empty value
+    ''' and leaves the old picture showing, so the picture box is emptied here.
+    ''' </summary>
+    Friend Sub ClearPictureWhenEmpty(ByVal ParamArray boxes() As PictureBox)
+        For Each box As PictureBox In boxes
+            AddHandler box.DataBindings("Image").Format, Sub(sender, e) If e.Value Is DBNull.Value Then box.Image = Nothing
+        Next
     End Sub
 
 End Module

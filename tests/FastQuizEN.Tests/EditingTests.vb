@@ -38,6 +38,21 @@ Public Class EditingTests
                    form.ΤάξηToolStripTextBox.Text = "A1"
                    form.FillByStudentToolStripButton.PerformClick()
                    Assert.Empty(form._MyDatabase_2DataSet.Εισαγωγή_Μαθητών.Rows)
+                   Assert.Equal("", form.ΕπώνυμοTextBox.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewStudentShowsNoPicture()
+        Ui.Run(Sub()
+                   Using picture As New Bitmap(3, 2), stream As New IO.MemoryStream()
+                       picture.Save(stream, Imaging.ImageFormat.Png)
+                       Put("Εισαγωγή Μαθητών", "Κωδικός μαθητή", "S-photo", "Φωτο", stream.ToArray())
+                   End Using
+                   Dim form As Form7 = Ui.Screen(Of Form7)(Function(main) main.Button1)
+                   Assert.NotNull(form.PhotoPictureBox.Image)
+                   form.Button2.PerformClick()
+                   Assert.Null(form.PhotoPictureBox.Image)
                End Sub)
     End Sub
 
@@ -65,8 +80,10 @@ Public Class EditingTests
                    Dim saved As DataRow = form._MyDatabase_2DataSet.Εισαγωγή_εξέτασης.Rows.Cast(Of DataRow)().Single(Function(r) r("Κωδικός μαθητή").Equals("S-8"))
                    Assert.True(CLng(saved("Κωδικός εξέτασης")) > 0)
 
-                   Dim shown As List(Of String) = Ui.Messages(Sub() form.Button4.PerformClick(), DialogResult.No)
-                   Assert.StartsWith("Export Complete!", Assert.Single(shown))
+                   ' Yes, open the file: no program opens it here, which is shown, and the screen stays.
+                   Dim shown As List(Of String) = Ui.Messages(Sub() form.Button4.PerformClick(), DialogResult.Yes)
+                   Assert.Equal(2, shown.Count)
+                   Assert.StartsWith("Export Complete!", shown(0))
                    Using book As New ClosedXML.Excel.XLWorkbook("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
                        Dim sheet = book.Worksheet(1)
                        Dim grid As DataGridView = form.Εισαγωγή_εξέτασηςDataGridView
@@ -135,6 +152,22 @@ Public Class EditingTests
                                                   Call New Ασκήσεις_συμπλήρωσης_κενούTableAdapter().Fill(d.Ασκήσεις_συμπλήρωσης_κενού)
                                                   Return d.Ασκήσεις_συμπλήρωσης_κενού
                                               End Function))
+    End Sub
+
+    <Fact>
+    Public Sub ToolbarSaveKeepsTheValueBeingTyped()
+        Ui.Run(Sub()
+                   Put("Ασκήσεις συμπλήρωσης κενού", "Ενότητα", "Course", "Ομάδα", "Chapter 1", "Απάντηση 1", "Moscow")
+                   Dim form As Form15 = Ui.Screen(Of Form15)(Function(main) main.Button5)
+                   ' The cursor is still in the box when the toolbar's Save is clicked.
+                   form.ActiveControl = form.Απάντηση_1TextBox
+                   form.Απάντηση_1TextBox.Text = "Kremlin"
+                   form.Ασκήσεις_συμπλήρωσης_κενούBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal("Kremlin", Stored(Function(d)
+                                                      Call New Ασκήσεις_συμπλήρωσης_κενούTableAdapter().Fill(d.Ασκήσεις_συμπλήρωσης_κενού)
+                                                      Return d.Ασκήσεις_συμπλήρωσης_κενού
+                                                  End Function).Single()("Απάντηση 1"))
+               End Sub)
     End Sub
 
     <Fact>

@@ -90,6 +90,14 @@ Public Class ExamTests
     End Sub
 
     <Fact>
+    Public Sub CourseAndChapterBoxesShowAtTheirDesignedWidth()
+        Ui.Run(Sub()
+                   Dim form As Form6 = Ui.Screen(Of Form6)(Function(main) main.Button8)
+                   Assert.Equal({100, 100}, {form.ΕνότηταToolStripTextBox1.Width, form.ΟμάδαToolStripTextBox1.Width})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TrueFalseExamRefusesWhatIsMissing()
         Ui.Run(Sub()
                    Put("Ασκήσεις Σωστού-Λάθους", "Ενότητα", "C1", "Ομάδα", "G1", "Ερώτηση 1", "The sun is a star")

@@ -102,7 +102,8 @@ Public Module Ui
     Public Function Messages(ByVal stepToRun As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Return Answering(stepToRun, Function(f) f.GetType().Name = "MessageBoxForm",
             Function(box, count)
-                Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
+                ' Mono's Yes button has no DialogResult of its own.
+                Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer OrElse b.Text = answer.ToString())
                 If button IsNot Nothing Then button.PerformClick() Else box.Close()
                 ' Mono's MessageBoxForm paints its text from this field.
                 Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
