@@ -101,12 +101,17 @@ Public Class StartPathTests
         End Try
     End Function
 
+    ''' <summary>Clicks Run Trial; returns the trial's end date shown.</summary>
+    Private Shared Function RunTrial() As String
+        Return OnForm(Of ActivationForm)(Function(f)
+                                             f.btnTrial.PerformClick()
+                                             Return f.explbl.Text
+                                         End Function)
+    End Function
+
     ''' <summary>Run Trial, Enter with the four details, then close the main window.</summary>
     Private Shared Sub FirstRun()
-        Dim trialEnd As String = OnForm(Of ActivationForm)(Function(f)
-                                                               f.btnTrial.PerformClick()
-                                                               Return f.explbl.Text
-                                                           End Function)
+        Dim trialEnd As String = RunTrial()
         OnForm(Of InsertForm)(Function(f)
                                   f.TextBox1.Text = "1st Lyceum"
                                   f.TextBox2.Text = "B2"
@@ -124,10 +129,7 @@ Public Class StartPathTests
 
     ''' <summary>The next start: the trial's end date, then Run Trial and what the main window shows.</summary>
     Private Shared Sub NextRun()
-        Dim trialEnd As String = OnForm(Of ActivationForm)(Function(f)
-                                                               f.btnTrial.PerformClick()
-                                                               Return f.explbl.Text
-                                                           End Function)
+        Dim trialEnd As String = RunTrial()
         AppDomain.CurrentDomain.SetData("result", OnForm(Of Form1)(Function(f)
                                                                        Dim shown As String() = {trialEnd, f.Label5.Text, f.Label6.Text, f.Label7.Text, f.Label8.Text}
                                                                        f.Close()
