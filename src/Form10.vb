@@ -259,7 +259,11 @@ Public Class Form10
         ' Each tick shows xrm first and then decrements it. Starting from 3, the label reads 3, 2,
         ' 1 and 0, and the alarm fires on the fourth tick. So a duration of N takes N+1 seconds.
         Label6.Text = xrm
-        If xrm = 0 Then
+        If Not IsNumeric(xrm) Then
+            Timer1.Enabled = False
+            Exit Sub
+        End If
+        If xrm <= 0 Then
             Timer1.Enabled = False
             ' xrm is reset to the duration so that the next START runs a full countdown.
             xrm = Label5.Text
