@@ -83,21 +83,23 @@ Public Class Form11
         ' has a target folder.
         System.IO.Directory.CreateDirectory(folderPath)
 
-        ' delete excel if it exists in the folder
-        If My.Computer.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx") Then
-            My.Computer.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
-        End If
-        'save excel
-        xlWorkSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
+        Try
+            ' delete excel if it exists in the folder
+            If My.Computer.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx") Then
+                My.Computer.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
+            End If
+            'save excel
+            xlWorkSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Pairing Exercises\Pairing Exercises.xlsx")
+        Finally
+            xlWorkBook.Close(False)
+            xlApp.Quit()
 
-        xlWorkBook.Close()
-        xlApp.Quit()
-
-        ' The COM references are released after Quit so that the Excel instance is not kept alive
-        ' by this process.
-        releaseObject(xlApp)
-        releaseObject(xlWorkBook)
-        releaseObject(xlWorkSheet)
+            ' The COM references are released after Quit so that the Excel instance is not kept alive
+            ' by this process.
+            releaseObject(xlApp)
+            releaseObject(xlWorkBook)
+            releaseObject(xlWorkSheet)
+        End Try
 
 
         Dim answer As MsgBoxResult

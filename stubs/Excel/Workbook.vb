@@ -18,8 +18,8 @@ Public Class Workbook
         End Get
     End Property
 
-    ''' <summary>Closes the workbook; what was not saved is dropped.</summary>
-    Public Sub Close()
+    ''' <summary>Closes the workbook; what was not saved is dropped, whatever SaveChanges says.</summary>
+    Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         Book.Dispose()
     End Sub
 
