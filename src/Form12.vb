@@ -369,9 +369,14 @@ Partial Public Class Form12
     ''' </summary>
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Label2.Text = xrm
+        ' Without a numeric count the timer stops until a valid time is set and Button3 starts it.
+        If Not IsNumeric(xrm) Then
+            Timer1.Enabled = False
+            Exit Sub
+        End If
         ' At zero the timer stops and the count is reloaded from Label3, so the next start runs
         ' the full time again.
-        If xrm = 0 Then
+        If xrm <= 0 Then
             Timer1.Enabled = False
             xrm = Label3.Text
             ' Background mode plays the sound while the message box is shown.
