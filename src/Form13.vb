@@ -89,51 +89,55 @@ Public Class Form13
         ' Δέχεται τα αρχικά αποτελέσματα από τη Datagridview
         'Ενεργοποίηση της βιβλιοθήκης Microsoft Excel και εκκίνησή της
         Dim excelApp = New Excel.Application()
-        Dim excelBook As Excel.Workbook = excelApp.Workbooks.Add(missing)
-        Dim excelWorksheet As Excel.Worksheet = excelBook.ActiveSheet
+        Dim excelBook As Excel.Workbook = Nothing
+        Dim excelWorksheet As Excel.Worksheet = Nothing
+        Try
+            excelBook = excelApp.Workbooks.Add(missing)
+            excelWorksheet = excelBook.ActiveSheet
 
-        ' Grid row xrow goes to sheet row xrow+2 and grid column xcol to sheet column xcol+1, with
-        ' row 1 kept for headers; for example, grid cell (0,0) lands in Cells(2,1). Headers are
-        ' written only inside these loops, so an empty grid gives a blank sheet.
-        For xrow = 0 To Ασκήσεις_επιλογής_του_σωστούDataGridView.RowCount - 1  'Οριζόντια
+            ' Grid row xrow goes to sheet row xrow+2 and grid column xcol to sheet column xcol+1, with
+            ' row 1 kept for headers; for example, grid cell (0,0) lands in Cells(2,1). Headers are
+            ' written only inside these loops, so an empty grid gives a blank sheet.
+            For xrow = 0 To Ασκήσεις_επιλογής_του_σωστούDataGridView.RowCount - 1  'Οριζόντια
 
-            For xcol = 0 To Ασκήσεις_επιλογής_του_σωστούDataGridView.ColumnCount - 1  'Κάθετα
+                For xcol = 0 To Ασκήσεις_επιλογής_του_σωστούDataGridView.ColumnCount - 1  'Κάθετα
 
-                For f = 1 To Ασκήσεις_επιλογής_του_σωστούDataGridView.Columns.Count
-                    'Αντιγραφή της κεφαλίδας(τίτλοι στηλών του πίνακα)
-                    excelWorksheet.Cells(1, f) = Ασκήσεις_επιλογής_του_σωστούDataGridView.Columns(f - 1).HeaderText
+                    For f = 1 To Ασκήσεις_επιλογής_του_σωστούDataGridView.Columns.Count
+                        'Αντιγραφή της κεφαλίδας(τίτλοι στηλών του πίνακα)
+                        excelWorksheet.Cells(1, f) = Ασκήσεις_επιλογής_του_σωστούDataGridView.Columns(f - 1).HeaderText
 
-                    'Αντιγραφή της τιμής του κελιού
-                    excelWorksheet.Cells(xrow + 2, xcol + 1) = Ασκήσεις_επιλογής_του_σωστούDataGridView.Item(xcol, xrow).Value
+                        'Αντιγραφή της τιμής του κελιού
+                        excelWorksheet.Cells(xrow + 2, xcol + 1) = Ασκήσεις_επιλογής_του_σωστούDataGridView.Item(xcol, xrow).Value
 
-                Next
+                    Next
 
-            Next       ' Για άλλο xcol
+                Next       ' Για άλλο xcol
 
-        Next           ' Για άλλο xrow
+            Next           ' Για άλλο xrow
 
-        'Εκχώρηση του αρχείου excel στον σκληρό δίσκο  
+            'Εκχώρηση του αρχείου excel στον σκληρό δίσκο  
 
-        IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise")
+            IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise")
 
-        ' The previous export is deleted first so that the same fixed path is reused on every run.
-        If (FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")) Then
-            ' If file found, delete it
-            FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
+            ' The previous export is deleted first so that the same fixed path is reused on every run.
+            If (FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")) Then
+                ' If file found, delete it
+                FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
 
-        End If
-        excelWorksheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
+            End If
+            excelWorksheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx")
 
+        Finally
+            ' Τερματισμός λειτουργίας Excel
+            If excelBook IsNot Nothing Then excelBook.Close(False)
+            ' The workbook is closed and Excel quit before the COM references are released below.
+            excelApp.Quit()
 
-        ' Τερματισμός λειτουργίας Excel
-        excelBook.Close()
-        ' The workbook is closed and Excel quit before the COM references are released below.
-        excelApp.Quit()
-
-        ' Απελευθέρωση αντικειμένου excel
-        releaseObject(excelApp)
-        releaseObject(excelBook)
-        releaseObject(excelWorksheet)
+            ' Απελευθέρωση αντικειμένου excel
+            releaseObject(excelApp)
+            If excelBook IsNot Nothing Then releaseObject(excelBook)
+            If excelWorksheet IsNot Nothing Then releaseObject(excelWorksheet)
+        End Try
 
         ' ενημέρωση χρήστη και άνοιγμα αρχείου excel
         Dim result As MsgBoxResult = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Multiple Choice Exercise\Multiple Choice Exercise.xlsx." & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
