@@ -232,7 +232,11 @@ Public Class Form14
         ' Each tick shows the value, then decrements it. Starting at 3, the display reads 3, 2, 1,
         ' 0, and the tick showing 0 stops the timer and restores Label3.
         Label2.Text = xrm
-        If xrm = 0 Then
+        If Not IsNumeric(xrm) Then
+            Timer1.Enabled = False
+            Exit Sub
+        End If
+        If xrm <= 0 Then
             Timer1.Enabled = False
             xrm = Label3.Text
             ' The sound plays in the background so the message box can appear while it plays.
