@@ -51,32 +51,35 @@ Public Class Form15
         Dim xlApp As New Microsoft.Office.Interop.Excel.Application
         Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook
         Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
-        xlWorkBook = xlApp.Workbooks.Add(misValue)
-        xlWorkSheet = xlWorkBook.ActiveSheet
-        ' Excel cells are 1-based and row 1 holds headers, so grid cell (column 2, row 0) goes to
-        ' sheet cell (2, 3). With zero rows the loops never run and even the headers are not
-        ' written.
-        For i = 0 To Ασκήσεις_συμπλήρωσης_κενούDataGridView.RowCount - 1
-            For j = 0 To Ασκήσεις_συμπλήρωσης_κενούDataGridView.ColumnCount - 1
-                For k As Integer = 1 To Ασκήσεις_συμπλήρωσης_κενούDataGridView.Columns.Count
-                    xlWorkSheet.Cells(1, k) = Ασκήσεις_συμπλήρωσης_κενούDataGridView.Columns(k - 1).HeaderText
-                    xlWorkSheet.Cells(i + 2, j + 1) = Ασκήσεις_συμπλήρωσης_κενούDataGridView(j, i).Value
+        Try
+            xlWorkBook = xlApp.Workbooks.Add(misValue)
+            xlWorkSheet = xlWorkBook.ActiveSheet
+            ' Excel cells are 1-based and row 1 holds headers, so grid cell (column 2, row 0) goes to
+            ' sheet cell (2, 3). With zero rows the loops never run and even the headers are not
+            ' written.
+            For i = 0 To Ασκήσεις_συμπλήρωσης_κενούDataGridView.RowCount - 1
+                For j = 0 To Ασκήσεις_συμπλήρωσης_κενούDataGridView.ColumnCount - 1
+                    For k As Integer = 1 To Ασκήσεις_συμπλήρωσης_κενούDataGridView.Columns.Count
+                        xlWorkSheet.Cells(1, k) = Ασκήσεις_συμπλήρωσης_κενούDataGridView.Columns(k - 1).HeaderText
+                        xlWorkSheet.Cells(i + 2, j + 1) = Ασκήσεις_συμπλήρωσης_κενούDataGridView(j, i).Value
+                    Next
                 Next
             Next
-        Next
-        System.IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise")
-        ' Deleting any earlier file first lets SaveAs write a fresh file at the same fixed path
-        ' each time.
-        If (FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")) Then
-            FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
-        End If
-        xlWorkSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
-        xlWorkBook.Close()
-        xlApp.Quit()
-        ' Each workbook, sheet and application wrapper is released so Excel can exit.
-        releaseObject(xlApp)
-        releaseObject(xlWorkBook)
-        releaseObject(xlWorkSheet)
+            System.IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise")
+            ' Deleting any earlier file first lets SaveAs write a fresh file at the same fixed path
+            ' each time.
+            If (FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")) Then
+                FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
+            End If
+            xlWorkSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx")
+        Finally
+            If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
+            xlApp.Quit()
+            ' Each workbook, sheet and application wrapper is released so Excel can exit.
+            releaseObject(xlApp)
+            releaseObject(xlWorkBook)
+            releaseObject(xlWorkSheet)
+        End Try
         Dim response As Microsoft.VisualBasic.MsgBoxResult
         response = MsgBox("Export Complete!" & System.Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Word Completion Exercise\Word Completion Exercise.xlsx" & System.Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
         If response = vbYes Then
