@@ -267,8 +267,12 @@ Public Class Form16
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label2.Text = xrm
+        If Not IsNumeric(xrm) Then
+            Timer1.Enabled = False
+            Return
+        End If
         ' The string xrm is compared with 0 numerically, so "0" matches.
-        If xrm = 0 Then
+        If xrm <= 0 Then
             Timer1.Enabled = False
             ' xrm is reset to the start value before the message box, so pressing START again runs
             ' a full countdown.
