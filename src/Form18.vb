@@ -90,6 +90,7 @@ Public Class Form18
             End If
         Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show(ex.Message)
+            Return
         End Try
 
         Κενό1Label1.Left = PosX1Label1.Text
@@ -383,11 +384,16 @@ Public Class Form18
         ' The value is shown before it is decremented, so the display lags. Starting from 2, the
         ' ticks show 2, 1 and 0, and the third tick ends the countdown; a start of 120 ends on
         ' tick 121.
+        If Not IsNumeric(xrm) Then
+            Timer1.Enabled = False
+            xrm = ""
+            Return
+        End If
         Label2.Text = xrm
 
         ' xrm is text compared with a number, so it is converted first. On reaching 0 the timer
         ' stops and xrm is reset to the start value for the next run.
-        If xrm = 0 Then
+        If xrm <= 0 Then
             Timer1.Enabled = False
             xrm = Label3.Text
 
