@@ -42,7 +42,7 @@ Public Class Form19
         ' Scrolls the maximized, auto-scrolling form back to its top-left corner.
         Me.AutoScrollPosition = New Point(0, 0)
         'Passing focus to another control
-        ΕνότηταTextBox.Focus.ToString()
+        Me.ActiveControl = ΕνότηταTextBox
 
         'ΕάνΔΕΝτο πεδίο ΔΕΝ είναι κενό
         If String.IsNullOrEmpty(PosX1Label1.Text) Then
@@ -193,8 +193,10 @@ Public Class Form19
         ' Validate pushes the focused bound control's text into the current row before the table
         ' is touched.
         Me.Validate()
-        ' With ClearBeforeFill set, this Fill empties and refills the table, so changes not yet
-        ' saved to the database are dropped from it.
+        Me.Φωτοκουίζ_2BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
+        ' With ClearBeforeFill set, this Fill empties and refills the table, so pending changes
+        ' are written to the database first and are not dropped by it.
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
         ' AddNew appends a blank row to the bound view and makes it current, so every bound text
         ' box, label, the picture and the grid selection now show that empty row.
@@ -237,27 +239,34 @@ Public Class Form19
         Else
             'Μήπως εκτός από το X είναι κενό και το Υ;
             If String.IsNullOrEmpty(PosY1Label1.Text) Then
-                ' Only the first pair is checked for empty text. Pairs 2 to 5 go through VB's
-                ' implicit String to Integer conversion, which throws InvalidCastException for
-                ' empty or non-numeric text. Markers before the failing pair have already moved;
-                ' the rest stay where they were.
+                ' An empty first pair ends the handler. Pairs 2 to 5 with empty text are skipped,
+                ' so those markers stay where they were; other text goes through VB's implicit
+                ' String to Integer conversion, which throws InvalidCastException when non-numeric.
                 Exit Sub
             End If
 
             Κενό1Label1.Left = PosX1Label1.Text
             Κενό1Label1.Top = PosY1Label1.Text
 
-            Κενό2Label1.Left = PosX2Label1.Text
-            Κενό2Label1.Top = PosY2Label1.Text
+            If Not String.IsNullOrEmpty(PosX2Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY2Label1.Text) Then
+                Κενό2Label1.Left = PosX2Label1.Text
+                Κενό2Label1.Top = PosY2Label1.Text
+            End If
 
-            Κενό3Label1.Left = PosX3Label1.Text
-            Κενό3Label1.Top = PosY3Label1.Text
+            If Not String.IsNullOrEmpty(PosX3Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY3Label1.Text) Then
+                Κενό3Label1.Left = PosX3Label1.Text
+                Κενό3Label1.Top = PosY3Label1.Text
+            End If
 
-            Κενό4Label1.Left = PosX4Label1.Text
-            Κενό4Label1.Top = PosY4Label1.Text
+            If Not String.IsNullOrEmpty(PosX4Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY4Label1.Text) Then
+                Κενό4Label1.Left = PosX4Label1.Text
+                Κενό4Label1.Top = PosY4Label1.Text
+            End If
 
-            Κενό5Label1.Left = PosX5Label1.Text
-            Κενό5Label1.Top = PosY5Label1.Text
+            If Not String.IsNullOrEmpty(PosX5Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY5Label1.Text) Then
+                Κενό5Label1.Left = PosX5Label1.Text
+                Κενό5Label1.Top = PosY5Label1.Text
+            End If
         End If
 
     End Sub
