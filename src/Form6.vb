@@ -276,7 +276,11 @@ Public Class Form6
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label5.Text = xrm
-        If xrm = 0 Then
+        If Not IsNumeric(xrm) Then
+            Timer1.Enabled = False
+            Exit Sub
+        End If
+        If xrm <= 0 Then
             Timer1.Enabled = False
             ' The countdown is reloaded from Label4, so the next START begins from the full total.
             xrm = Label4.Text
