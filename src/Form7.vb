@@ -152,20 +152,23 @@ Public Class Form7
         Next
 
 
-        System.IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Students Entry")
-        ' An existing file is removed first, so SaveAs writes a new file instead of finding one
-        ' already there.
-        If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx") Then
-            FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
-        End If
+        Try
+            System.IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Students Entry")
+            ' An existing file is removed first, so SaveAs writes a new file instead of finding one
+            ' already there.
+            If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx") Then
+                FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
+            End If
 
-        wSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
-        wBook.Close()
-        excel.Quit()
+            wSheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx")
+        Finally
+            wBook.Close(False)
+            excel.Quit()
 
-        releaseObject(excel)
-        releaseObject(wBook)
-        releaseObject(wSheet)
+            releaseObject(excel)
+            releaseObject(wBook)
+            releaseObject(wSheet)
+        End Try
 
         Dim result As MsgBoxResult = MsgBox("Export Complete!" & System.Environment.NewLine & _
                                             "The file was saved in position C:\Export Excel Filles\Fast Quiz\Students Entry\Students Entry.xlsx" & System.Environment.NewLine & _
