@@ -44,7 +44,7 @@ Public Class Form8
     End Sub
 
     ''' <summary>
-    ''' Performs the same save as Button2 but leaves the button states unchanged.
+    ''' Performs the same save as Button2, including resetting the button states.
     ''' </summary>
     Private Sub Εισαγωγή_εξέτασηςBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Εισαγωγή_εξέτασηςBindingNavigatorSaveItem.Click
         If Κωδικός_μαθητήTextBox.Text = Nothing Then
@@ -55,6 +55,8 @@ Public Class Form8
             Me.Εισαγωγή_εξέτασηςBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
             Me.Εισαγωγή_εξέτασηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Εισαγωγή_εξέτασης)
+            Button1.Enabled = True
+            Button2.Enabled = False
         End If
     End Sub
 
@@ -75,16 +77,19 @@ Public Class Form8
                 Next
             Next
         Next
-        ' CreateDirectory does nothing when the folder already exists.
-        IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Exams Entry")
-        ' Any earlier export at this fixed path is removed before saving.
-        If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx") = True Then FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
-        Worksheeta.SaveAs("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
-        Workboka.Close()
-        Excella.Quit()
-        releaseObject(Excella)
-        releaseObject(Workboka)
-        releaseObject(Worksheeta)
+        Try
+            ' CreateDirectory does nothing when the folder already exists.
+            IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Exams Entry")
+            ' Any earlier export at this fixed path is removed before saving.
+            If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx") = True Then FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
+            Worksheeta.SaveAs("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
+        Finally
+            Workboka.Close(False)
+            Excella.Quit()
+            releaseObject(Excella)
+            releaseObject(Workboka)
+            releaseObject(Worksheeta)
+        End Try
         Dim result As MsgBoxResult = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx" & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
         If result = MsgBoxResult.Yes Then
             Try
