@@ -51,6 +51,9 @@ Public Class Form11
         Ασκήσεις_αντιστοίχησηςBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Ασκήσεις_αντιστοίχησηςTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_αντιστοίχησης)
+        Button1.Enabled = True
+        Button2.Enabled = False
+        Button3.Enabled = True
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -65,7 +65,7 @@ Public Class Form13
     End Sub
 
     ''' <summary>
-    ''' Saves and reloads the same way as Button2, but leaves the button states unchanged.
+    ''' Saves and reloads the same way as Button2, and resets the button states as it does.
     ''' </summary>
     Private Sub Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_επιλογής_του_σωστούBindingNavigatorSaveItem.Click
         'Καθαροισμός όλων των προσωρινών αλλαγών που εκκρεμούν
@@ -79,6 +79,9 @@ Public Class Form13
 
         'Τα περιεχόμενα της Βάσης και της Φόρμας επανέρχονται στην προηγούμενη κατάσταση.
         Ασκήσεις_επιλογής_του_σωστούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_επιλογής_του_σωστού)
+        Button1.Enabled = True
+        Button2.Enabled = False
+        Button3.Enabled = True
 
     End Sub
 

@@ -45,6 +45,9 @@ Public Class Form15
         Me.Ασκήσεις_συμπλήρωσης_κενούBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_συμπλήρωσης_κενούTableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_συμπλήρωσης_κενού)
+        Button1.Enabled = True
+        Button2.Enabled = False
+        Button3.Enabled = True
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim misValue As Object = System.Reflection.Missing.Value

@@ -40,7 +40,7 @@ Public Class Form17
         Me.AutoScrollPosition = New Point(0, 0)
     End Sub
     ''' <summary>
-    ''' Saves like Button7 but leaves the Button6 and Button7 states unchanged.
+    ''' Saves like Button7, and resets the Button6 and Button7 states as it does.
     ''' </summary>
     Private Sub Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ασκήσεις_Φωτοκουίζ_1BindingNavigatorSaveItem.Click
         Me.Validate()
@@ -48,6 +48,8 @@ Public Class Form17
         Me.Ασκήσεις_Φωτοκουίζ_1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Ασκήσεις_Φωτοκουίζ_1TableAdapter.Fill(Me._MyDatabase_2DataSet.Ασκήσεις_Φωτοκουίζ_1)
+        Button6.Enabled = True
+        Button7.Enabled = False
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -271,8 +271,8 @@ Public Class Form19
 
     End Sub
     ''' <summary>
-    ''' Does the same four steps as Button2 but leaves the button states alone, so an open new
-    ''' exercise still blocks Exit until Button2 is used.
+    ''' Does the same steps as Button2, button states included, so a saved new exercise no longer
+    ''' blocks Exit.
     ''' </summary>
     Private Sub Φωτοκουίζ_2BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Φωτοκουίζ_2BindingNavigatorSaveItem.Click
         Me.Validate()
@@ -280,6 +280,9 @@ Public Class Form19
         Me.Φωτοκουίζ_2BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
         Me.Φωτοκουίζ_2TableAdapter.Fill(Me._MyDatabase_2DataSet.Φωτοκουίζ_2)
+        Button1.Enabled = True
+        Button2.Enabled = False
+        Button3.Enabled = False
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' The dialog result is ignored; FileOk is raised only when the user confirms a file, so
