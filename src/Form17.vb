@@ -11,7 +11,7 @@ Public Class Form17
         Button7.Enabled = False
         ' Scrolls the maximized, auto-scrolling form back to its top-left corner.
         Me.AutoScrollPosition = New Point(0, 0)
-        ΕνότηταTextBox.Focus.ToString()
+        Me.ActiveControl = ΕνότηταTextBox
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Validate pushes the focused control's pending edit into the current row before the
