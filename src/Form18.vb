@@ -48,9 +48,9 @@ Public Class Form18
         Label2.Text = xrm
 
         ' Empty coordinates mean no quiz row is current, so the blanks keep their designer
-        ' positions; only the first X and Y are tested. Below, Left takes the stored X and Top
-        ' takes the stored Y plus 225, each converted from label text. For example, a PosY1 of 100
-        ' puts blank 1 at Top 325.
+        ' positions, and so does a blank of 2 to 5 without stored coordinates. Below, Left takes
+        ' the stored X and Top takes the stored Y plus 225, each converted from label text. For
+        ' example, a PosY1 of 100 puts blank 1 at Top 325.
         If String.IsNullOrEmpty(PosX1Label1.Text) Then
             Return
         End If
@@ -60,14 +60,22 @@ Public Class Form18
 
         Κενό1Label1.Left = PosX1Label1.Text
         Κενό1Label1.Top = PosY1Label1.Text + 225
-        Κενό2Label1.Left = PosX2Label1.Text
-        Κενό2Label1.Top = PosY2Label1.Text + 225
-        Κενό3Label1.Left = PosX3Label1.Text
-        Κενό3Label1.Top = PosY3Label1.Text + 225
-        Κενό4Label1.Left = PosX4Label1.Text
-        Κενό4Label1.Top = PosY4Label1.Text + 225
-        Κενό5Label1.Left = PosX5Label1.Text
-        Κενό5Label1.Top = PosY5Label1.Text + 225
+        If Not String.IsNullOrEmpty(PosX2Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY2Label1.Text) Then
+            Κενό2Label1.Left = PosX2Label1.Text
+            Κενό2Label1.Top = PosY2Label1.Text + 225
+        End If
+        If Not String.IsNullOrEmpty(PosX3Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY3Label1.Text) Then
+            Κενό3Label1.Left = PosX3Label1.Text
+            Κενό3Label1.Top = PosY3Label1.Text + 225
+        End If
+        If Not String.IsNullOrEmpty(PosX4Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY4Label1.Text) Then
+            Κενό4Label1.Left = PosX4Label1.Text
+            Κενό4Label1.Top = PosY4Label1.Text + 225
+        End If
+        If Not String.IsNullOrEmpty(PosX5Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY5Label1.Text) Then
+            Κενό5Label1.Left = PosX5Label1.Text
+            Κενό5Label1.Top = PosY5Label1.Text + 225
+        End If
         ' Scrolls the maximized, auto-scrolling form back to its top.
         Me.AutoScrollPosition = New Point(0, 0)
 
@@ -95,14 +103,22 @@ Public Class Form18
 
         Κενό1Label1.Left = PosX1Label1.Text
         Κενό1Label1.Top = PosY1Label1.Text + 225
-        Κενό2Label1.Left = PosX2Label1.Text
-        Κενό2Label1.Top = PosY2Label1.Text + 225
-        Κενό3Label1.Left = PosX3Label1.Text
-        Κενό3Label1.Top = PosY3Label1.Text + 225
-        Κενό4Label1.Left = PosX4Label1.Text
-        Κενό4Label1.Top = PosY4Label1.Text + 225
-        Κενό5Label1.Left = PosX5Label1.Text
-        Κενό5Label1.Top = PosY5Label1.Text + 225
+        If Not String.IsNullOrEmpty(PosX2Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY2Label1.Text) Then
+            Κενό2Label1.Left = PosX2Label1.Text
+            Κενό2Label1.Top = PosY2Label1.Text + 225
+        End If
+        If Not String.IsNullOrEmpty(PosX3Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY3Label1.Text) Then
+            Κενό3Label1.Left = PosX3Label1.Text
+            Κενό3Label1.Top = PosY3Label1.Text + 225
+        End If
+        If Not String.IsNullOrEmpty(PosX4Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY4Label1.Text) Then
+            Κενό4Label1.Left = PosX4Label1.Text
+            Κενό4Label1.Top = PosY4Label1.Text + 225
+        End If
+        If Not String.IsNullOrEmpty(PosX5Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY5Label1.Text) Then
+            Κενό5Label1.Left = PosX5Label1.Text
+            Κενό5Label1.Top = PosY5Label1.Text + 225
+        End If
         ' Hides every right and wrong mark; only a successful Save shows them again.
         PictureBox1.Visible = False
         PictureBox2.Visible = False
