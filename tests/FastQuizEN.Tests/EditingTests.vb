@@ -92,7 +92,12 @@ Public Class EditingTests
                            Assert.Equal(Convert.ToString(grid(c - 1, 0).Value), Convert.ToString(sheet.Cell(2, c).Value))
                        Next
                    End Using
-                   form.Button3.PerformClick()
+
+                   ' A new entry saved with the toolbar's Save lets the screen close too.
+                   form.Button1.PerformClick()
+                   Ui.Enter(form, "Κωδικός μαθητή", "S-9")
+                   form.Εισαγωγή_εξέτασηςBindingNavigatorSaveItem.PerformClick()
+                   Assert.Empty(Ui.Messages(Sub() form.Button3.PerformClick()))
                    Ui.Pump()
                    Assert.True(form.IsDisposed)
                End Sub)
@@ -224,9 +229,7 @@ Public Class EditingTests
                        Sub(f)
                            ' The user drags each marker by (20, 10) from its place in the column.
                            For Each marker As Label In Markers(f)
-                               Raise(marker, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-                               Raise(marker, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 25, 15, 0))
-                               Raise(marker, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 25, 15, 0))
+                               Drag(marker)
                            Next
                            Assert.Equal({"1133", "374"}, {f.PosX1Label1.Text, f.PosY1Label1.Text})
                        End Sub)
@@ -243,7 +246,34 @@ Public Class EditingTests
                    form.Button5.PerformClick()
                    Assert.Equal(New Point(1133, 374), form.Κενό1Label1.Location)
                    Assert.Equal(New Point(1133, 617), form.Κενό5Label1.Location)
+
+                   ' Insert keeps an edit not yet saved.
+                   Ui.Enter(form, "Ομάδα", "Chapter 2")
+                   form.Button1.PerformClick()
+                   Assert.Equal("Chapter 2", Stored(Function(d)
+                                                        Call New Φωτοκουίζ_2TableAdapter().Fill(d.Φωτοκουίζ_2)
+                                                        Return d.Φωτοκουίζ_2
+                                                    End Function).Single(Function(r) r("Ενότητα").Equals("Course Form19"))("Ομάδα"))
+
+                   ' An exercise with only the first marker placed: the other markers stay where they are.
+                   Ui.Enter(form, "Ενότητα", "One marker")
+                   Drag(form.Κενό1Label1)
+                   form.Button2.PerformClick()
+                   form.Φωτοκουίζ_2BindingSource.Position = form.Φωτοκουίζ_2BindingSource.Find("Ενότητα", "One marker")
+                   For Each marker As Label In Markers(form)
+                       marker.Location = Point.Empty
+                   Next
+                   form.Button5.PerformClick()
+                   Assert.Equal(New Point(1133, 374), form.Κενό1Label1.Location)
+                   Assert.Equal(Point.Empty, form.Κενό2Label1.Location)
                End Sub)
+    End Sub
+
+    ''' <summary>Drags the marker by (20, 10) from where it is, as the user does.</summary>
+    Private Shared Sub Drag(ByVal marker As Label)
+        Raise(marker, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(marker, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 25, 15, 0))
+        Raise(marker, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 25, 15, 0))
     End Sub
 
     Private Shared Function Markers(ByVal form As Form19) As Label()

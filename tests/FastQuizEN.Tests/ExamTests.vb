@@ -313,6 +313,10 @@ Public Class ExamTests
         Ui.Run(Sub()
                    PutPhotoQuiz2("C1", 100, 10)
                    Dim f As Form18 = Ui.Screen(Of Form18)(Function(m) m.Button13)
+                   ' An exercise with only its first blank placed moves only that blank.
+                   Put("Φωτοκουίζ 2", "Ενότητα", "C3", "Ομάδα", "G1", "PosX1", 300, "PosY1", 30)
+                   Assert.Empty(Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Select1ToolStripButton, "C3", "G1"))
+                   Assert.Equal({300, 102, 103, 104, 105}, {f.Κενό1Label1.Left, f.Κενό2Label1.Left, f.Κενό3Label1.Left, f.Κενό4Label1.Left, f.Κενό5Label1.Left})
                    Assert.Equal({"The Course or Chapter does not exist."}, Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Select1ToolStripButton, "C1", "G9"))
                    Assert.Equal("", f.Απάντηση1Label1.Text)
                    Pick(f.ΕνότηταToolStripTextBox1, f.ΟμάδαToolStripTextBox1, f.Select1ToolStripButton, "C1", "G1")
@@ -400,6 +404,19 @@ Public Class ExamTests
                    Assert.Equal({"Change Time:"}, asked)
                    Assert.Equal("3", shown.Text)
                    Assert.False(timer.Enabled)
+
+                   ' Change Time cancelled while the countdown runs: the next tick stops it.
+                   Click(f, "START")
+                   Ui.Inputs(Sub() Click(f, "Change Time"))
+                   Tick(timer)
+                   Assert.False(timer.Enabled)
+
+                   ' A time below zero ends at the first tick.
+                   Ui.Inputs(Sub() Click(f, "Change Time"), "-1")
+                   Assert.Single(Ui.Messages(Sub()
+                                                 Click(f, "START")
+                                                 Tick(timer)
+                                             End Sub))
                End Sub)
     End Sub
 
