@@ -62,9 +62,9 @@ Public Class Form8
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Dim MissVal = System.Reflection.Missing.Value
-        Dim Excella = New Microsoft.Office.Interop.Excel.Application
-        Dim Workboka = Excella.Workbooks.Add(MissVal)
-        Dim Worksheeta = CType(Workboka.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
+        Dim excelApp = New Microsoft.Office.Interop.Excel.Application
+        Dim excelBook = excelApp.Workbooks.Add(MissVal)
+        Dim excelWorksheet = CType(excelBook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
         Dim Ri As Integer
         Dim Ci As Integer
         ' Grid indexes start at 0 and sheet cells at 1, with row 1 kept for headers, so grid cell
@@ -72,8 +72,8 @@ Public Class Form8
         For Ri = 0 To Εισαγωγή_εξέτασηςDataGridView.RowCount - 1
             For Ci = 0 To Εισαγωγή_εξέτασηςDataGridView.ColumnCount - 1
                 For i As Integer = 1 To Εισαγωγή_εξέτασηςDataGridView.Columns.Count
-                    Worksheeta.Cells(1, i) = Εισαγωγή_εξέτασηςDataGridView.Columns(i - 1).HeaderText
-                    Worksheeta.Cells(Ri + 2, Ci + 1) = Εισαγωγή_εξέτασηςDataGridView.Item(Ci, Ri).Value
+                    excelWorksheet.Cells(1, i) = Εισαγωγή_εξέτασηςDataGridView.Columns(i - 1).HeaderText
+                    excelWorksheet.Cells(Ri + 2, Ci + 1) = Εισαγωγή_εξέτασηςDataGridView.Item(Ci, Ri).Value
                 Next
             Next
         Next
@@ -82,13 +82,13 @@ Public Class Form8
             IO.Directory.CreateDirectory("C:\Export Excel Filles\Fast Quiz\Exams Entry")
             ' Any earlier export at this fixed path is removed before saving.
             If FileIO.FileSystem.FileExists("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx") = True Then FileIO.FileSystem.DeleteFile("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
-            Worksheeta.SaveAs("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
+            excelWorksheet.SaveAs("C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx")
         Finally
-            Workboka.Close(False)
-            Excella.Quit()
-            releaseObject(Excella)
-            releaseObject(Workboka)
-            releaseObject(Worksheeta)
+            excelBook.Close(False)
+            excelApp.Quit()
+            releaseObject(excelApp)
+            releaseObject(excelBook)
+            releaseObject(excelWorksheet)
         End Try
         Dim result As MsgBoxResult = MsgBox("Export Complete!" & Environment.NewLine & "The file was saved in position C:\Export Excel Filles\Fast Quiz\Exams Entry\Exams Entry.xlsx" & Environment.NewLine & "Would you like to open this file?", MsgBoxStyle.YesNo)
         If result = MsgBoxResult.Yes Then
