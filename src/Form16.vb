@@ -103,7 +103,7 @@ Public Class Form16
         Button5.Enabled = False
         Button6.Enabled = True
         Me.AutoScrollPosition = New System.Drawing.Point(0, 0)
-        Κωδικός_μαθητήTextBox.Focus().ToString()
+        Κωδικός_μαθητήTextBox.Focus()
 
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -170,7 +170,7 @@ Public Class Form16
             Button6.Enabled = False
             Button5.Enabled = True
             Me.AutoScrollPosition = New System.Drawing.Point(0, 0)
-            Κωδικός_μαθητήTextBox.Focus().ToString()
+            Κωδικός_μαθητήTextBox.Focus()
         End If
     End Sub
     ''' <summary>

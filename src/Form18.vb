@@ -239,7 +239,7 @@ Public Class Form18
         Κενό4Label1.Text = Nothing
         Κενό5Label1.Text = Nothing
         Me.AutoScrollPosition = New Point(0, 0)
-        Κωδικός_μαθητήTextBox.Focus().ToString()
+        Κωδικός_μαθητήTextBox.Focus()
     End Sub
     ''' <summary>
     ''' The checks run in a fixed order and stop at the first failure with a message. The order is
@@ -341,7 +341,7 @@ Public Class Form18
                 Button5.Enabled = True
                 Button6.Enabled = False
                 Me.AutoScrollPosition = New Point(0, 0)
-                Κωδικός_μαθητήTextBox.Focus().ToString()
+                Κωδικός_μαθητήTextBox.Focus()
             End If
         End If
 

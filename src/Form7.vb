@@ -69,8 +69,8 @@ Public Class Form7
         Button4.Enabled = False
         Button5.Enabled = False
 
-        ' Puts the caret in the ID box. The Boolean that Focus returns is not used.
-        Me.Κωδικός_μαθητήTextBox.Focus.ToString()
+        ' Puts the caret in the ID box.
+        Me.Κωδικός_μαθητήTextBox.Focus()
 
     End Sub
 

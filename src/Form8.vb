@@ -23,7 +23,7 @@ Public Class Form8
         Me.Εισαγωγή_εξέτασηςBindingSource.AddNew()
         Me.Εισαγωγή_εξέτασηςBindingSource.MoveLast() ' Under Mono, AddNew leaves the old row current.
         Me.TableAdapterManager.UpdateAll(Me._MyDatabase_2DataSet)
-        Κωδικός_μαθητήTextBox.Focus.ToString()
+        Κωδικός_μαθητήTextBox.Focus()
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
