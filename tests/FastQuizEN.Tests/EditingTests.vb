@@ -2,7 +2,7 @@ Imports System.Linq
 Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 
 ''' <summary>
-''' Issue 3's jobs: the students, exam records and exercise screens, opened from Form1 as the
+''' The editing jobs: the students, exam records and exercise screens, opened from Form1 as the
 ''' program opens them, saving into this run's fresh database.
 ''' </summary>
 Public Class EditingTests

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports FastQuizEN._MyDatabase_2DataSetTableAdapters
 
 ''' <summary>
-''' Issue 4's jobs: the six exam screens and their countdown, opened from Form1 as the program opens
+''' The exam jobs: the six exam screens and their countdown, opened from Form1 as the program opens
 ''' them, on a fresh database holding the exercises (and an earlier exam) each test puts in.
 ''' </summary>
 Public Class ExamTests

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' Issue 5's job: ActivationForm's Order button e-mails a request for an activation code. Each
+''' The order job: ActivationForm's Order button e-mails a request for an activation code. Each
 ''' test starts the SMTP stand-in (stubs/SmtpStandIn) on 127.0.0.1:587, points the SmtpHost
 ''' setting at this machine, and stops the stand-in at the end.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports System.Threading
 
 ''' <summary>
-''' Issue 2's jobs: the trial gate, Trial, Activate, InsertForm's Enter and Clear, and Form1, driven
+''' The start jobs: the trial gate, Trial, Activate, InsertForm's Enter and Clear, and Form1, driven
 ''' through the forms' default instances as the program joins them.
 ''' </summary>
 Public Class StartPathTests
