@@ -60,25 +60,23 @@ Public Class Form18
 
         Κενό1Label1.Left = PosX1Label1.Text
         Κενό1Label1.Top = PosY1Label1.Text + 225
-        If Not String.IsNullOrEmpty(PosX2Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY2Label1.Text) Then
-            Κενό2Label1.Left = PosX2Label1.Text
-            Κενό2Label1.Top = PosY2Label1.Text + 225
-        End If
-        If Not String.IsNullOrEmpty(PosX3Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY3Label1.Text) Then
-            Κενό3Label1.Left = PosX3Label1.Text
-            Κενό3Label1.Top = PosY3Label1.Text + 225
-        End If
-        If Not String.IsNullOrEmpty(PosX4Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY4Label1.Text) Then
-            Κενό4Label1.Left = PosX4Label1.Text
-            Κενό4Label1.Top = PosY4Label1.Text + 225
-        End If
-        If Not String.IsNullOrEmpty(PosX5Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY5Label1.Text) Then
-            Κενό5Label1.Left = PosX5Label1.Text
-            Κενό5Label1.Top = PosY5Label1.Text + 225
-        End If
+        PlaceBlank(Κενό2Label1, PosX2Label1, PosY2Label1)
+        PlaceBlank(Κενό3Label1, PosX3Label1, PosY3Label1)
+        PlaceBlank(Κενό4Label1, PosX4Label1, PosY4Label1)
+        PlaceBlank(Κενό5Label1, PosX5Label1, PosY5Label1)
         ' Scrolls the maximized, auto-scrolling form back to its top.
         Me.AutoScrollPosition = New Point(0, 0)
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts the blank at the stored X and the stored Y plus 225, each converted from label text; a
+    ''' blank without both stays where it is.
+    ''' </summary>
+    Private Sub PlaceBlank(ByVal blank As Label, ByVal x As Label, ByVal y As Label)
+        If String.IsNullOrEmpty(x.Text) OrElse String.IsNullOrEmpty(y.Text) Then Return
+        blank.Left = x.Text
+        blank.Top = y.Text + 225
     End Sub
 
     ''' <summary>
@@ -103,22 +101,10 @@ Public Class Form18
 
         Κενό1Label1.Left = PosX1Label1.Text
         Κενό1Label1.Top = PosY1Label1.Text + 225
-        If Not String.IsNullOrEmpty(PosX2Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY2Label1.Text) Then
-            Κενό2Label1.Left = PosX2Label1.Text
-            Κενό2Label1.Top = PosY2Label1.Text + 225
-        End If
-        If Not String.IsNullOrEmpty(PosX3Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY3Label1.Text) Then
-            Κενό3Label1.Left = PosX3Label1.Text
-            Κενό3Label1.Top = PosY3Label1.Text + 225
-        End If
-        If Not String.IsNullOrEmpty(PosX4Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY4Label1.Text) Then
-            Κενό4Label1.Left = PosX4Label1.Text
-            Κενό4Label1.Top = PosY4Label1.Text + 225
-        End If
-        If Not String.IsNullOrEmpty(PosX5Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY5Label1.Text) Then
-            Κενό5Label1.Left = PosX5Label1.Text
-            Κενό5Label1.Top = PosY5Label1.Text + 225
-        End If
+        PlaceBlank(Κενό2Label1, PosX2Label1, PosY2Label1)
+        PlaceBlank(Κενό3Label1, PosX3Label1, PosY3Label1)
+        PlaceBlank(Κενό4Label1, PosX4Label1, PosY4Label1)
+        PlaceBlank(Κενό5Label1, PosX5Label1, PosY5Label1)
         ' Hides every right and wrong mark; only a successful Save shows them again.
         PictureBox1.Visible = False
         PictureBox2.Visible = False

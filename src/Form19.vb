@@ -248,27 +248,21 @@ Public Class Form19
             Κενό1Label1.Left = PosX1Label1.Text
             Κενό1Label1.Top = PosY1Label1.Text
 
-            If Not String.IsNullOrEmpty(PosX2Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY2Label1.Text) Then
-                Κενό2Label1.Left = PosX2Label1.Text
-                Κενό2Label1.Top = PosY2Label1.Text
-            End If
-
-            If Not String.IsNullOrEmpty(PosX3Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY3Label1.Text) Then
-                Κενό3Label1.Left = PosX3Label1.Text
-                Κενό3Label1.Top = PosY3Label1.Text
-            End If
-
-            If Not String.IsNullOrEmpty(PosX4Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY4Label1.Text) Then
-                Κενό4Label1.Left = PosX4Label1.Text
-                Κενό4Label1.Top = PosY4Label1.Text
-            End If
-
-            If Not String.IsNullOrEmpty(PosX5Label1.Text) AndAlso Not String.IsNullOrEmpty(PosY5Label1.Text) Then
-                Κενό5Label1.Left = PosX5Label1.Text
-                Κενό5Label1.Top = PosY5Label1.Text
-            End If
+            PlaceMarker(Κενό2Label1, PosX2Label1, PosY2Label1)
+            PlaceMarker(Κενό3Label1, PosX3Label1, PosY3Label1)
+            PlaceMarker(Κενό4Label1, PosX4Label1, PosY4Label1)
+            PlaceMarker(Κενό5Label1, PosX5Label1, PosY5Label1)
         End If
 
+    End Sub
+    ''' <summary>
+    ''' Puts the marker at the X and Y held by its position labels, each converted from label text; a
+    ''' marker without both stays where it is.
+    ''' </summary>
+    Private Sub PlaceMarker(ByVal marker As Label, ByVal x As Label, ByVal y As Label)
+        If String.IsNullOrEmpty(x.Text) OrElse String.IsNullOrEmpty(y.Text) Then Return
+        marker.Left = x.Text
+        marker.Top = y.Text
     End Sub
     ''' <summary>
     ''' Does the same steps as Button2, button states included, so a saved new exercise no longer
